@@ -1,0 +1,61 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class custForm
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' InitializeComponent must run before anything else, because every control field below is
+    ''' Nothing until it is created there.
+    ''' </summary>
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Managed components are released only when disposing is True, because during finalization
+        ' they may already be collected. components stays Nothing when the form holds no
+        ' container-owned components, hence the check.
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        ' The base call must run even when components is Nothing, since it destroys the window
+        ' handle and disposes the child controls.
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Nkey7 As System.Windows.Forms.Label
+    Friend WithEvents backkey As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Nkey0 As System.Windows.Forms.Label
+    Friend WithEvents butPanel As System.Windows.Forms.Panel
+    Friend WithEvents hiddenTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents KeyBdBut As System.Windows.Forms.Button
+    ''' <summary>
+    ''' Like Timer1, this timer ticks on the UI thread and only while Enabled is True.
+    ''' </summary>
+    Friend WithEvents Timerscroll As System.Windows.Forms.Timer
+
+    ''' <summary>
+    ''' Dim at class level makes these fields Private. The string fields start as Nothing and the
+    ''' Integer fields as 0 until code sets them.
+    ''' </summary>
+    Dim pkey As String
+    Dim lastselected As Integer
+    Dim rf As Integer
+    Dim repeat As Integer
+    Dim keyPressed As String
+    Dim retotaltags As Integer
+    Dim starttag As Integer
+    Dim pag As Integer
+    Dim start As Integer
+    ''' <summary>
+    ''' Color is a structure, so New Color gives the same value as Color.Empty, for which IsEmpty is
+    ''' True.
+    ''' </summary>
+    Dim z As Color = New Color
+End Class

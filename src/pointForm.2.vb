@@ -1,0 +1,33 @@
+Imports System.Drawing.Printing
+Imports C1.Win.C1Spell
+Imports RareFind.DigitalDocumentCreation
+Partial Public Class pointForm
+    Inherits System.Windows.Forms.Form
+
+    Public colorbut(9) As Color
+    Dim tpaid(8) As Decimal
+    ''' <summary>
+    ''' Each box array holds eight rows, indices 0 to 7, because Visual Basic bounds give the upper
+    ''' index.
+    ''' </summary>
+    Dim partbox(7) As TextBox, desbox(7) As TextBox, taxbox(7) As TextBox, sellbox(7) As TextBox, Qtybox(7) As TextBox
+    Dim hotbut(44) As Button
+    Dim sort As Integer = 1, newInv As Integer = 0
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            ' Base disposal sits in Finally so the form is still released if disposing components
+            ' throws.
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+End Class
