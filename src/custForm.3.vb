@@ -585,7 +585,7 @@ L0:
 
             ' A typed number is padded to five characters to match custnum0, e.g. "42" becomes
             ' "00042". Otherwise the typed text matches as a case-insensitive name prefix.
-            If Right("00000" & keysfind, 5) = custtemparay0(I).custnum0 Then
+            If Strings.Right("00000" & keysfind, 5) = custtemparay0(I).custnum0 Then
 
                 custlistnum = I
                 repeat = 0

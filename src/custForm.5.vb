@@ -28,7 +28,7 @@ Partial Public Class custForm
 Ljump1:
     For I = 1 To custtempendi
       ' Numbers are compared zero-padded to five characters: "42" becomes "00042".
-      If Right("00000" & keysfind, 5) = custtemparay0(I).custnum0 Then
+      If Strings.Right("00000" & keysfind, 5) = custtemparay0(I).custnum0 Then
         custlistnum = I
         repeat = 0
         GoTo Ljump2

@@ -12,7 +12,7 @@ Partial Public Class pointForm
     ''' </summary>
     Dim partbox(7) As TextBox, desbox(7) As TextBox, taxbox(7) As TextBox, sellbox(7) As TextBox, Qtybox(7) As TextBox
     Dim hotbut(44) As Button
-    Dim sort As Integer = 1, newInv As Integer = 0
+    Dim sort As Integer = 1
 
     Public Sub New()
         InitializeComponent()

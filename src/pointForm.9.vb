@@ -380,4 +380,116 @@ Partial Public Class pointForm
         Me.BringToFront()
     End Sub
 
+    ''' <summary>
+    ''' Drops the sale once the user agrees: the stock its lines took is put back and the till starts
+    ''' a new sale. A recalled invoice keeps its stock, which belongs to the invoice still in its book.
+    ''' </summary>
+    Public Sub AbortBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AbortBut.Click
+        If MsgBox("Abort this sale and clear all of its lines?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Abort Sale") = MsgBoxResult.No Then
+            If posmode = 1 Then scanBox.Select()
+            Exit Sub
+        End If
+        If PosTop0.loadedInv0 <> "1" Then
+            For I = 0 To 79
+                AdjustStockAndSales(0, posBot0.posItem0(I), "N", Val(PosTop0.month0), Val(PosTop0.year0), 1)
+            Next
+        End If
+        resetpos()
+    End Sub
+
+    ''' <summary>
+    ''' A sale with a total goes on hold, head and lines, in a file of its own; on an empty sale the
+    ''' held sales are listed and the one chosen comes back as the current sale.
+    ''' </summary>
+    Private Sub onholdbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles onholdbut.Click
+        Dim holdfile As String
+        If Val(PosTop0.total0) <> 0 Then
+            holdfile = "Hold" & Format(Now, "MMddHHmmss") & ".h" & Format(Val(computer), "00")
+            saveone(holdfile, 1, 1, 27, posbotln)
+            saveone(holdfile, 1, 2, 28, posbotln)
+            resetpos()
+        Else
+            Holdform.ShowDialog()
+            Me.BringToFront()
+            holdfile = Trim(Holdform.holdfile)
+            If holdfile = "" Then Exit Sub
+            loadone(holdfile, 1, 1, 27, posbotln)
+            loadone(holdfile, 1, 2, 28, posbotln)
+            Kill(NetPath & holdfile)
+            nameBox.Text = Trim(PosTop0.Name0)
+            addBox.Text = Trim(PosTop0.add0)
+            CityBox.Text = Trim(PosTop0.city0)
+            PostBox.Text = Trim(PosTop0.post0)
+            phBox.Text = Trim(PosTop0.ph0)
+            taxexempCk.Checked = PosTop0.taxempt0 = "1"
+            RetailCk.Checked = PosTop0.rate0 = "R"
+            WholeCk.Checked = PosTop0.rate0 = "W"
+            bulkCk.Checked = PosTop0.rate0 = "B"
+            TradeCk.Checked = PosTop0.rate0 = "T"
+            custrecnum = Val(PosTop0.actnum0)
+            savecustname()
+            rwmod.saveone("Curbot" & computer & ".pos", 1, 1, 27, posbotln)
+            rowstart = 0 : botrecnum = 0 : lastRec = 0
+            lastposline0 = posBot0.posItem0(botrecnum)
+            fillboxs()
+            newInv = 0
+            scanBut_Click(Nothing, Nothing)
+        End If
+        ' Lit while held sales are waiting, as at start-up.
+        Holdform.FileListBox1.Refresh()
+        If Holdform.FileListBox1.Items.Count > 0 Then
+            onholdbut.BackgroundImage = My.Resources.butinorg
+        Else
+            onholdbut.BackgroundImage = Nothing
+        End If
+    End Sub
+
+    Private Sub listInvBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles listInvBut.Click, invbut.Click
+        listForm.listmode = 1
+        listForm.ShowDialog()
+        Me.BringToFront()
+    End Sub
+
+    Private Sub ArchiveBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ArchiveBut.Click
+        listForm.listmode = 2
+        listForm.ShowDialog()
+        Me.BringToFront()
+    End Sub
+
+    Private Sub abkbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles abkbut.Click
+        custBut_Click(sender, e)
+        CustListBut_Click(sender, e)
+    End Sub
+
+    Private Sub pricebut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pricebut.Click
+        findBut_Click(sender, e)
+    End Sub
+
+    Private Sub menuBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles menuBut.Click
+        hotkeyshow_Click(sender, e)
+    End Sub
+
+    Private Sub ordbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ordbut.Click
+        utilform.inputPanel.BackgroundImage = My.Resources.lGreenbaklt
+        utilform.ExTaxKey.Visible = False
+        utilform.inputPanel.Visible = True
+        utilform.InputLabel.Text = "ENTER ORDER NUMBER."
+        utilform.TextBox.Text = Trim(PosTop0.orderNo0)
+        utilform.ShowDialog()
+        Me.BringToFront()
+        If Trim(Rub) <> "" Then
+            PosTop0.orderNo0 = Trim(Rub) & " "
+            saveone("Curtop" & computer & ".pos", 1, 1, 28, postopln)
+        End If
+        If posmode = 1 Then scanBox.Select()
+    End Sub
+
+    ''' <summary>
+    ''' Once the delay set by the caller has passed, the pole display shows the sale's total.
+    ''' </summary>
+    Private Sub TimerPole_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerPole.Tick
+        TimerPole.Enabled = False
+        If posCompSetup0.poleOn0 = "1" Then setupform.displaypole("TOTAL = " & Trim(GtotLabel.Text), Trim(posCompSetup0.poleMess0), False)
+    End Sub
+
 End Class
