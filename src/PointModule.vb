@@ -364,7 +364,7 @@ Public Module PointModule
     Public PosTop0 As posTopType
     Public posBot0 As posBotType
     Public lastposline0 As posLineType
-    Public IvTopRec0 As invTopType
+    Public IvTopRec0 As invTopType = rwmod.blankrec(New invTopType)
     Public IvToptemp0 As invTopType
     Public ivlist0(80) As posLineType
     Public IvBot10 As invBot1Type

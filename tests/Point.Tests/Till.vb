@@ -2,6 +2,8 @@ Imports System.Reflection
 Imports System.Threading
 Imports Point.PointModule
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Starts the till as its users do, on a fresh copy of the sample shop in a folder of its own,
 ''' on a thread of its own (so every form is a new default instance), and answers its modal
@@ -40,6 +42,7 @@ Public Class Till
         restart = 0
         Eboxtext = Nothing
         NetPath = ".\"
+        IvTopRec0 = Point.rwmod.blankrec(IvTopRec0)
         If setup IsNot Nothing Then setup()
         Dim th As New Thread(Sub() RunOnThread(body))
         th.SetApartmentState(ApartmentState.STA)
@@ -169,6 +172,13 @@ Public Class Till
         Dim args As New KeyEventArgs(k)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {args})
         GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
+    ''' <summary>Types text into a box as a scanner does: the text, then the key up that looks it up.</summary>
+    Public Shared Sub Scan(ByVal box As TextBox, ByVal text As String, Optional ByVal last As Keys = Keys.Enter)
+        box.Text = text
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.End)})
+        Key(box, last)
     End Sub
 
     ''' <summary>Lets timers and queued messages run for ms milliseconds.</summary>
