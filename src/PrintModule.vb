@@ -25,7 +25,32 @@ Public Module PrintModule
         Return g
     End Function
 
-    Private Function PrnFont() As Font
+    ''' <summary>
+    ''' Mono's printing (libgdiplus) draws and measures text in points (1/72 inch) whatever the
+    ''' PageUnit, with fonts sized for the screen's dpi (a third too big at 96 dpi), while lines and
+    ''' boxes keep to the PageUnit; there text positions, sizes and widths are converted.
+    ''' </summary>
+    Private ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+    Private monoScaleCache As Single = 0
+
+    Private Function MonoFontScale() As Single
+        If monoScaleCache = 0 Then
+            monoScaleCache = 0.75F
+            Try
+                Using bm As New Bitmap(1, 1), gg As Graphics = Graphics.FromImage(bm)
+                    If gg.DpiX > 0 Then monoScaleCache = 72.0F / gg.DpiX
+                End Using
+            Catch
+            End Try
+        End If
+        Return monoScaleCache
+    End Function
+
+    Private Function TextInPoints(ByVal e As Object) As Boolean
+        Return OnMono AndAlso TypeOf e Is PrintPageEventArgs
+    End Function
+
+    Private Function PrnFont(ByVal e As Object) As Font
         Dim st As FontStyle = FontStyle.Regular
         If PFontBold Then st = st Or FontStyle.Bold
         If PFontItalic Then st = st Or FontStyle.Italic
@@ -34,6 +59,7 @@ Public Module PrintModule
         If name = "" Then name = "Arial"
         Dim size As Single = PFontSize
         If size <= 0 Then size = 10
+        If TextInPoints(e) Then size = size * MonoFontScale()
         Return New Font(name, size, st, GraphicsUnit.Point)
     End Function
 
@@ -42,6 +68,23 @@ Public Module PrintModule
         Dim f As StringFormat = CType(StringFormat.GenericTypographic.Clone(), StringFormat)
         f.FormatFlags = f.FormatFlags Or StringFormatFlags.MeasureTrailingSpaces Or StringFormatFlags.NoWrap
         Return f
+    End Function
+
+    ''' <summary>
+    ''' The lowest y (page units, before aliney) that still lies on the page. Mono's print Graphics has
+    ''' no clip bounds, so the page size stands in there.
+    ''' </summary>
+    Public Function PrnPageBottom(ByVal e As Object) As Single
+        Dim g As Graphics = PrnGraphics(e)
+        Dim clip As RectangleF = g.VisibleClipBounds
+        If clip.Height > 0 Then Return clip.Bottom
+        If TypeOf e Is PrintPageEventArgs Then
+            Dim pe As PrintPageEventArgs = CType(e, PrintPageEventArgs)
+            Dim h As Single = pe.PageSettings.PrintableArea.Height
+            If h <= 0 Then h = pe.PageBounds.Height - 25
+            Return h
+        End If
+        Return 1100
     End Function
 
     Private Function PrnPen() As Pen
@@ -58,9 +101,11 @@ Public Module PrintModule
         text = Replace(text, Chr(0), "")
         If text = "" Then Exit Sub
         Dim g As Graphics = PrnGraphics(e)
-        Using f As Font = PrnFont(), b As New SolidBrush(PForeColor), sf As StringFormat = PrnFormat()
-            If Not leftAligned Then x = x - g.MeasureString(text, f, New PointF(0, 0), sf).Width
-            g.DrawString(text, f, b, x + alinex, y + aliney, sf)
+        Using f As Font = PrnFont(e), b As New SolidBrush(PForeColor), sf As StringFormat = PrnFormat()
+            If Not leftAligned Then x = x - PrnMeasure(e, g, text, f, sf)
+            x = x + alinex : y = y + aliney
+            If TextInPoints(e) Then x = x * 0.72F : y = y * 0.72F
+            g.DrawString(text, f, b, x, y, sf)
         End Using
     End Sub
 
@@ -107,9 +152,15 @@ Public Module PrintModule
     Public Function TextWidth(ByVal e As Object, ByVal text As String) As Single
         If text Is Nothing OrElse text = "" Then Return 0
         Dim g As Graphics = PrnGraphics(e)
-        Using f As Font = PrnFont(), sf As StringFormat = PrnFormat()
-            Return g.MeasureString(text, f, New PointF(0, 0), sf).Width
+        Using f As Font = PrnFont(e), sf As StringFormat = PrnFormat()
+            Return PrnMeasure(e, g, text, f, sf)
         End Using
+    End Function
+
+    Private Function PrnMeasure(ByVal e As Object, ByVal g As Graphics, ByVal text As String, ByVal f As Font, ByVal sf As StringFormat) As Single
+        Dim w As Single = g.MeasureString(text, f, New PointF(0, 0), sf).Width
+        If TextInPoints(e) Then w = w / 0.72F
+        Return w
     End Function
 
     ''' <summary>
@@ -120,8 +171,7 @@ Public Module PrintModule
     ''' </summary>
     Public Sub TextLongprint(ByVal e As Object, ByVal text As String, ByVal width As Single, ByVal x As Single, ByRef y As Integer, ByVal maxLines As Integer, ByVal lineHeight As Single, ByVal indent As Integer)
         Dim lines As List(Of String) = WrapText(e, text, width, indent)
-        Dim g As Graphics = PrnGraphics(e)
-        Dim bottom As Single = g.VisibleClipBounds.Bottom - aliney
+        Dim bottom As Single = PrnPageBottom(e) - aliney
         Dim n As Integer = 0
         Dim cont As Boolean
         For Each l As String In lines
@@ -277,13 +327,30 @@ Public Module PrintModule
                 MsgBox("The help page " & page & " was not found." & vbCr & path, MsgBoxStyle.Exclamation, "Help")
                 Exit Sub
             End If
-            Dim psi As New ProcessStartInfo(path)
-            psi.UseShellExecute = True
+            ' Mono on Linux does not hand documents to the desktop's opener itself: xdg-open does.
+            Dim opener As String = ""
+            If Environment.OSVersion.Platform = PlatformID.Unix Then opener = FindProgram("xdg-open")
+            Dim psi As ProcessStartInfo
+            If opener <> "" Then
+                psi = New ProcessStartInfo(opener, """" & path & """")
+                psi.UseShellExecute = False
+            Else
+                psi = New ProcessStartInfo(path)
+                psi.UseShellExecute = True
+            End If
             Process.Start(psi)
         Catch ex As Exception
             MsgBox("The help page " & page & " could not be opened." & vbCr & ex.Message, MsgBoxStyle.Exclamation, "Help")
         End Try
     End Sub
+
+    ' The full path of a program on the PATH, "" when there is none.
+    Private Function FindProgram(ByVal name As String) As String
+        For Each dir As String In If(Environment.GetEnvironmentVariable("PATH"), "").Split(System.IO.Path.PathSeparator)
+            If dir <> "" AndAlso System.IO.File.Exists(System.IO.Path.Combine(dir, name)) Then Return System.IO.Path.Combine(dir, name)
+        Next
+        Return ""
+    End Function
 
     ''' <summary>
     ''' The serial check at start-up (code = first 3 characters of the serial, program = 4). No key

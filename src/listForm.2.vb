@@ -22,7 +22,7 @@ Partial Public Class listForm
     ''' default printer, copys times. n = 1 (the invoice) is the only kind there is.
     ''' </summary>
     Public Sub printtype(ByVal n As Integer)
-        If pgDoc Is Nothing Then pgDoc = New PrintDocument()
+        pgDoc = New PrintDocument()
         ' The setup's alignment (mm) moves everything on the page, as on custForm's print-outs.
         alinex = Val(posCompSetup0.LEFTaline0) * 3.935
         aliney = Val(posCompSetup0.TOPaline0) * 3.935
@@ -41,7 +41,8 @@ Partial Public Class listForm
             PFontName = "Arial" : PFontItalic = False : PFontUnderline = False
             PForeColor = Color.Black
             e.Graphics.PageUnit = GraphicsUnit.Display
-            Dim bottom As Single = e.Graphics.VisibleClipBounds.Bottom - aliney - 30
+            Dim bottom As Single = PrnPageBottom(e) - aliney - 30
+            Dim printed As Integer = 0     ' lines on this page; a page always takes at least one
             Dim y As Integer = pgHeading(e)
 
             ' Lines
@@ -53,7 +54,7 @@ Partial Public Class listForm
                     If desc.Count = 0 Then desc.Add("")
                     If desc.Count > 3 Then desc.RemoveRange(3, desc.Count - 3)
                     Dim h As Integer = 15 * desc.Count + 3
-                    If y + h > bottom - 20 Then
+                    If y + h > bottom - 20 And printed > 0 Then
                         pgMore(e, y)
                         Exit Sub
                     End If
@@ -72,12 +73,13 @@ Partial Public Class listForm
                     y = y + 3
                     PDrawWidth = 0.25
                     PrintLine(e, pgQty, y - 2, pgTotal, y - 2)
+                    printed = printed + 1
                 End If
                 pgLine = pgLine + 1
             End While
 
             ' Totals
-            If y + 120 > bottom Then
+            If y + 120 > bottom And printed > 0 Then
                 pgMore(e, y)
                 Exit Sub
             End If

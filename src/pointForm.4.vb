@@ -798,11 +798,11 @@ Partial Public Class pointForm
         'Label6
         '
         Me.Label6.BackColor = System.Drawing.Color.Transparent
-        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label6.Location = New System.Drawing.Point(2, 98)
+        Me.Label6.Location = New System.Drawing.Point(0, 98)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(34, 18)
+        Me.Label6.Size = New System.Drawing.Size(38, 18)
         Me.Label6.TabIndex = 1
         Me.Label6.Text = "Line"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1478,7 +1478,7 @@ Partial Public Class pointForm
         Me.Label8.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Label8.Location = New System.Drawing.Point(4, 324)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(44, 24)
+        Me.Label8.Size = New System.Drawing.Size(40, 24)
         Me.Label8.TabIndex = 14
         Me.Label8.Text = "Tax"
         Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1489,9 +1489,9 @@ Partial Public Class pointForm
         Me.taxtotLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.taxtotLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.taxtotLabel.ForeColor = System.Drawing.Color.Black
-        Me.taxtotLabel.Location = New System.Drawing.Point(50, 322)
+        Me.taxtotLabel.Location = New System.Drawing.Point(46, 322)
         Me.taxtotLabel.Name = "taxtotLabel"
-        Me.taxtotLabel.Size = New System.Drawing.Size(100, 28)
+        Me.taxtotLabel.Size = New System.Drawing.Size(96, 28)
         Me.taxtotLabel.TabIndex = 15
         Me.taxtotLabel.Tag = "Tax included in the total of this sale."
         Me.taxtotLabel.Text = "0.00"
@@ -1501,11 +1501,11 @@ Partial Public Class pointForm
         'Label24
         '
         Me.Label24.BackColor = System.Drawing.Color.Transparent
-        Me.Label24.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label24.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label24.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label24.Location = New System.Drawing.Point(154, 324)
+        Me.Label24.Location = New System.Drawing.Point(144, 324)
         Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(120, 24)
+        Me.Label24.Size = New System.Drawing.Size(140, 24)
         Me.Label24.TabIndex = 16
         Me.Label24.Text = "Cash out / Change"
         Me.Label24.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1516,9 +1516,9 @@ Partial Public Class pointForm
         Me.changeLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.changeLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.changeLabel.ForeColor = System.Drawing.Color.Black
-        Me.changeLabel.Location = New System.Drawing.Point(276, 322)
+        Me.changeLabel.Location = New System.Drawing.Point(286, 322)
         Me.changeLabel.Name = "changeLabel"
-        Me.changeLabel.Size = New System.Drawing.Size(120, 28)
+        Me.changeLabel.Size = New System.Drawing.Size(110, 28)
         Me.changeLabel.TabIndex = 17
         Me.changeLabel.Tag = "Cash out of this sale, or the change to give after payment."
         Me.changeLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1529,9 +1529,9 @@ Partial Public Class pointForm
         Me.Label7.BackColor = System.Drawing.Color.Transparent
         Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label7.Location = New System.Drawing.Point(400, 322)
+        Me.Label7.Location = New System.Drawing.Point(398, 322)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(70, 28)
+        Me.Label7.Size = New System.Drawing.Size(72, 28)
         Me.Label7.TabIndex = 18
         Me.Label7.Text = "TOTAL"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1648,7 +1648,7 @@ Partial Public Class pointForm
         Me.QtyNCk.FlatAppearance.BorderColor = System.Drawing.Color.Gray
         Me.QtyNCk.FlatAppearance.CheckedBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(200, Byte), Integer), CType(CType(120, Byte), Integer))
         Me.QtyNCk.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.QtyNCk.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.QtyNCk.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.QtyNCk.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.QtyNCk.Location = New System.Drawing.Point(426, 4)
         Me.QtyNCk.Name = "QtyNCk"
@@ -1667,7 +1667,7 @@ Partial Public Class pointForm
         Me.PriceNCk.FlatAppearance.BorderColor = System.Drawing.Color.Gray
         Me.PriceNCk.FlatAppearance.CheckedBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(200, Byte), Integer), CType(CType(120, Byte), Integer))
         Me.PriceNCk.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.PriceNCk.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PriceNCk.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PriceNCk.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.PriceNCk.Location = New System.Drawing.Point(542, 4)
         Me.PriceNCk.Name = "PriceNCk"
@@ -1686,7 +1686,7 @@ Partial Public Class pointForm
         Me.DisNCk.FlatAppearance.BorderColor = System.Drawing.Color.Gray
         Me.DisNCk.FlatAppearance.CheckedBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(200, Byte), Integer), CType(CType(120, Byte), Integer))
         Me.DisNCk.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.DisNCk.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DisNCk.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DisNCk.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.DisNCk.Location = New System.Drawing.Point(658, 4)
         Me.DisNCk.Name = "DisNCk"
@@ -2599,11 +2599,11 @@ Partial Public Class pointForm
         'Label83
         '
         Me.Label83.BackColor = System.Drawing.Color.Transparent
-        Me.Label83.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label83.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label83.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label83.Location = New System.Drawing.Point(4, 8)
+        Me.Label83.Location = New System.Drawing.Point(2, 8)
         Me.Label83.Name = "Label83"
-        Me.Label83.Size = New System.Drawing.Size(70, 20)
+        Me.Label83.Size = New System.Drawing.Size(76, 20)
         Me.Label83.TabIndex = 0
         Me.Label83.Text = "Customer:"
         Me.Label83.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -2614,9 +2614,9 @@ Partial Public Class pointForm
         Me.nameBotPan.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.nameBotPan.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.nameBotPan.ForeColor = System.Drawing.Color.Black
-        Me.nameBotPan.Location = New System.Drawing.Point(76, 6)
+        Me.nameBotPan.Location = New System.Drawing.Point(80, 6)
         Me.nameBotPan.Name = "nameBotPan"
-        Me.nameBotPan.Size = New System.Drawing.Size(300, 24)
+        Me.nameBotPan.Size = New System.Drawing.Size(296, 24)
         Me.nameBotPan.TabIndex = 1
         Me.nameBotPan.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.nameBotPan.UseMnemonic = False

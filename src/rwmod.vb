@@ -187,8 +187,9 @@ Public Module rwmod
     Private Function appendrec(Of T)(ByVal fileName As String, ByVal rec As T, ByVal recLen As Integer) As Integer
         Dim recNum As Integer = reccount(NetPath & fileName, recLen) + 1
         Dim fn As Integer = FreeFile()
+        Dim v As ValueType = CObj(padrec(rec))
         FileOpen(fn, NetPath & fileName, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, recLen)
-        FilePut(fn, padrec(rec), recNum)
+        FilePut(fn, v, recNum)
         FileClose(fn)
         Return recNum
     End Function

@@ -22,8 +22,8 @@ Partial Public Class setupform
     ''' flag changes nothing that is sent.
     ''' </summary>
     Public Sub displaypole(ByVal line1 As String, ByVal line2 As String, ByVal flag As Boolean)
-        Dim text As String = Chr(12) & PoleLine(line1) & PoleLine(line2)
-        SendToComPort(posCompSetup0.PoleComPort0, 9600, DeviceBytes(text), "pole display")
+        Dim msg As String = Chr(12) & PoleLine(line1) & PoleLine(line2)
+        SendToComPort(posCompSetup0.PoleComPort0, 9600, DeviceBytes(msg), "pole display")
     End Sub
 
     Private Function PoleLine(ByVal s As String) As String
@@ -37,7 +37,6 @@ Partial Public Class setupform
     Private WithEvents dkDoc As PrintDocument
     Private dkLine As Integer       ' next ivlist0 line to print
     Private dkPage As Integer
-    Private dkTotalsDone As Boolean
 
     Private Const dkLeft As Single = 5
     Private Const dkRight As Single = 285    ' about 3 inches wide
@@ -48,25 +47,29 @@ Partial Public Class setupform
     ''' docket printer (queue DockPrinter0; the default printer when blank), copys times.
     ''' </summary>
     Public Sub PrintPosType()
-        If dkDoc Is Nothing Then dkDoc = New PrintDocument()
+        dkDoc = New PrintDocument()
         Dim q As String = PrnClean(posCompSetup0.DockPrinter0)
-        Try
-            If q <> "" Then
-                dkDoc.PrinterSettings.PrinterName = q
-                If Not dkDoc.PrinterSettings.IsValid Then
-                    MsgBox("The docket printer " & q & " was not found." & vbCr & "The docket goes to the default printer.", MsgBoxStyle.Exclamation, "Print")
-                    dkDoc.PrinterSettings = New PrinterSettings()
-                End If
+        If q <> "" Then
+            Dim found As String = ""
+            Try
+                For Each pn As String In PrinterSettings.InstalledPrinters
+                    If String.Compare(pn, q, True) = 0 Then found = pn : Exit For
+                Next
+                If found <> "" Then dkDoc.PrinterSettings.PrinterName = found
+            Catch ex As Exception
+                found = ""
+                dkDoc = New PrintDocument()
+            End Try
+            If found = "" Then
+                MsgBox("The docket printer " & q & " was not found." & vbCr & "The docket goes to the default printer.", MsgBoxStyle.Exclamation, "Print")
             End If
-        Catch ex As Exception
-            dkDoc.PrinterSettings = New PrinterSettings()
-        End Try
+        End If
         dkDoc.OriginAtMargins = False
         PrnSend(dkDoc, "Docket")
     End Sub
 
     Private Sub dkDoc_BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles dkDoc.BeginPrint
-        dkLine = 1 : dkPage = 1 : dkTotalsDone = False
+        dkLine = 1 : dkPage = 1
     End Sub
 
     Private Sub dkDoc_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles dkDoc.PrintPage
@@ -76,7 +79,8 @@ Partial Public Class setupform
             PFontName = "Arial" : PFontItalic = False : PFontUnderline = False
             PForeColor = Color.Black : PDrawWidth = 0.5
             e.Graphics.PageUnit = GraphicsUnit.Display
-            Dim bottom As Single = e.Graphics.VisibleClipBounds.Bottom - 10
+            Dim bottom As Single = PrnPageBottom(e) - 10
+            Dim printed As Integer = 0     ' lines on this page; a page always takes at least one
             Dim y As Integer = 5
             Dim tx As String
 
@@ -124,7 +128,7 @@ Partial Public Class setupform
                     Dim desc As List(Of String) = WrapText(e, PrnClean(l.partname0), dkRight - dkLeft - 30)
                     If desc.Count > 3 Then desc.RemoveRange(3, desc.Count - 3)
                     Dim h As Integer = 13 * (1 + desc.Count) + 2
-                    If y + h > bottom - 20 Then
+                    If y + h > bottom - 20 And printed > 0 Then
                         PrintText(e, "continued...", dkLeft, y)
                         dkPage = dkPage + 1
                         e.HasMorePages = True
@@ -143,12 +147,13 @@ Partial Public Class setupform
                         y = y + 13
                     Next
                     y = y + 2
+                    printed = printed + 1
                 End If
                 dkLine = dkLine + 1
             End While
 
             ' Totals (on a new page when they do not fit).
-            If y + 110 > bottom Then
+            If y + 110 > bottom And printed > 0 Then
                 dkPage = dkPage + 1
                 e.HasMorePages = True
                 Exit Sub

@@ -10,7 +10,7 @@ Imports Point.PointModule
 ''' dialogs from the queue the test fills.
 ''' </summary>
 Public Class Till
-    Private Shared answers As New List(Of Func(Of Form, Boolean))
+    Private Shared answers As New List(Of KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form)))
     Private Shared waited As Integer
     Private Shared failure As Exception
     ''' <summary>Title and text of every message box the till showed, in order.</summary>
@@ -97,12 +97,15 @@ Public Class Till
             waited = 0
             Exit Sub
         End If
-        If answers.Count > 0 AndAlso answers(0)(dialog) Then
+        ' The answer is posted, not run here, so that a dialog it opens can be answered in turn.
+        If answers.Count > 0 AndAlso answers(0).Key(dialog) Then
+            dialog.BeginInvoke(answers(0).Value, dialog)
             answers.RemoveAt(0)
             waited = 0
             Exit Sub
         End If
         waited += 1
+        If waited Mod 20 = 0 Then Console.WriteLine("waiting on " & Describe(dialog) & " forms: " & String.Join(",", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & If(x.Modal, "*", "") & If(x.Visible, "v", ""))))
         If waited > 100 Then
             waited = 0
             If failure Is Nothing Then failure = New Exception("unanswered dialog: " & Describe(dialog))
@@ -129,37 +132,32 @@ Public Class Till
         Return f.Name & " " & f.Text
     End Function
 
-    Public Shared Sub Enqueue(ByVal answer As Func(Of Form, Boolean))
-        answers.Add(answer)
+    ''' <summary>Queues an answer: act runs on the next modal dialog that takes.</summary>
+    Public Shared Sub Enqueue(ByVal takes As Func(Of Form, Boolean), ByVal act As Action(Of Form))
+        answers.Add(New KeyValuePair(Of Func(Of Form, Boolean), Action(Of Form))(takes, act))
     End Sub
 
     ''' <summary>Presses button (its text without the ampersand) on the next message box.</summary>
     Public Shared Sub Msg(ByVal button As String)
-        Enqueue(Function(f)
-                    If Not IsMessage(f) Then Return False
+        Enqueue(AddressOf IsMessage,
+                Sub(f)
                     Messages.Add(f.Text & ": " & MessageText(f))
                     f.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
-                    Return True
-                End Function)
+                End Sub)
     End Sub
 
     ''' <summary>Types text into the input panel of utilform and presses OK.</summary>
     Public Shared Sub Input(ByVal text As String)
-        Enqueue(Function(f)
-                    If Not f Is Forms.utilform OrElse Not Forms.utilform.inputPanel.Visible Then Return False
+        Enqueue(Function(f) f Is Forms.utilform AndAlso Forms.utilform.inputPanel.Visible,
+                Sub(f)
                     Forms.utilform.TextBox.Text = text
                     Forms.utilform.okBut.PerformClick()
-                    Return True
-                End Function)
+                End Sub)
     End Sub
 
     ''' <summary>Runs act on the next modal form of the given type.</summary>
     Public Shared Sub OnForm(Of T As Form)(ByVal act As Action(Of T))
-        Enqueue(Function(f)
-                    If Not TypeOf f Is T Then Return False
-                    act(CType(f, T))
-                    Return True
-                End Function)
+        Enqueue(Function(f) TypeOf f Is T, Sub(f) act(CType(f, T)))
     End Sub
 
     ''' <summary>Clicks a control as the mouse does: a check box toggles and raises Click.</summary>
