@@ -10,6 +10,8 @@ Public Class Holdform
     Private Sub Holdform_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         ' Only the modal showing refreshes; the start-up Show must do nothing else.
         If Me.Visible And Me.Modal Then
+            ' Mono leaves a form that was shown once before disabled in its own ShowDialog.
+            Me.Enabled = True
             holdfile = ""
             FileListBox1.Refresh()
             If FileListBox1.Items.Count > 0 Then FileListBox1.SelectedIndex = 0

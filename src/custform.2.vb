@@ -29,6 +29,9 @@ Partial Public Class custForm
     End Sub
 
     Public Sub custForm_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        ' A dialog that only hides leaves the form that opened it disabled under Mono; a result
+        ' ends the dialog as a close does.
+        If Me.Visible = False And Me.Modal Then Me.DialogResult = DialogResult.Cancel
         If Me.Visible = False Then Exit Sub
         H = 0
         loadone("ANamedata.bw1", H, 0, 0, custln)

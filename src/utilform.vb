@@ -4,6 +4,9 @@ Public Class utilform
         ' Hiding clears every panel. The caller must set exactly one panel visible before showing,
         ' because the size and position below depend on which panel is visible at that moment.
         If Me.Visible = False Then
+            ' A dialog that only hides leaves the form that opened it disabled under Mono; a
+            ' result ends the dialog as a close does.
+            If Me.Modal Then Me.DialogResult = DialogResult.Cancel
             condPrintbut.Visible = False
             viewbut.Visible = False
             inputPanel.Visible = False

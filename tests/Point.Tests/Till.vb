@@ -172,6 +172,18 @@ Public Class Till
         GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
     End Sub
 
+    ''' <summary>Focus comes to a box, as when it is clicked or tabbed to.</summary>
+    Public Shared Sub Enter(ByVal c As Control)
+        c.Select()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Focus leaves a box.</summary>
+    Public Shared Sub Leave(ByVal c As Control)
+        c.FindForm().SelectNextControl(c, True, True, True, True)
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Types text into a box as a scanner does: the text, then the key up that looks it up.</summary>
     Public Shared Sub Scan(ByVal box As TextBox, ByVal text As String, Optional ByVal last As Keys = Keys.Enter)
         box.Text = text
