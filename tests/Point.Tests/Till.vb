@@ -172,6 +172,22 @@ Public Class Till
         GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
     End Sub
 
+    ''' <summary>Presses and lets go of an on-screen key.</summary>
+    Public Shared Sub Press(ByVal key As Control)
+        Dim m As New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0)
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(key, {m})
+        GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(key, {m})
+    End Sub
+
+    ''' <summary>Answers an InputBox with text.</summary>
+    Public Shared Sub InputBoxAnswer(ByVal title As String, ByVal text As String)
+        Enqueue(Function(f) f.Text = title,
+                Sub(f)
+                    f.Controls.OfType(Of TextBox)().First().Text = text
+                    f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                End Sub)
+    End Sub
+
     ''' <summary>Focus comes to a box, as when it is clicked or tabbed to.</summary>
     Public Shared Sub Enter(ByVal c As Control)
         c.Select()
