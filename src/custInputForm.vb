@@ -6,8 +6,8 @@
 ''' </summary>
 Public Class custInputForm
 
-    ' True once OK has saved, so closing does not write the record again.
-    Private saved As Boolean
+    ' False while the dialog is open and unsaved; closing then clears the lock.
+    Private saved As Boolean = True
 
     Private Sub custInputForm_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If Not Me.Visible Then Exit Sub

@@ -71,7 +71,11 @@ Partial Public Class listForm
     Private Sub additem(ByVal recnum As Integer, ByVal number As String, ByVal day As String, ByVal month As String, ByVal year As String, ByVal name As String, ByVal total As String, ByVal stat As String)
         Dim item As New ListViewItem(number)
         item.Tag = recnum
-        item.SubItems.Add(Trim(day) & "/" & Trim(month) & "/" & Trim(year))
+        If Trim(day & month & year) = "" Then
+            item.SubItems.Add("")
+        Else
+            item.SubItems.Add(Trim(day) & "/" & Trim(month) & "/" & Trim(year))
+        End If
         item.SubItems.Add(Trim(name))
         item.SubItems.Add(Format(Val(total), "0.00"))
         Select Case Trim(stat)

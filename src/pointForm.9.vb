@@ -445,6 +445,11 @@ Partial Public Class pointForm
     End Sub
 
     Private Sub listInvBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles listInvBut.Click, invbut.Click
+        ' An invoice is recalled only into an empty sale, as a held sale is taken back.
+        If Val(PosTop0.total0) <> 0 Then
+            MsgBox("Finish or abort this sale before recalling an invoice", MsgBoxStyle.Exclamation, "Invoices")
+            Exit Sub
+        End If
         listForm.listmode = 1
         listForm.ShowDialog()
         Me.BringToFront()
