@@ -40,6 +40,10 @@ Public Class Till
         Messages.Clear()
         failure = Nothing
         restart = 0
+        csort = 1
+        CUSTfindList = 0
+        subfind = 0
+        hotmenu = 0
         Eboxtext = Nothing
         NetPath = ".\"
         IvTopRec0 = Point.rwmod.blankrec(IvTopRec0)
@@ -99,7 +103,15 @@ Public Class Till
         End If
         ' The answer is posted, not run here, so that a dialog it opens can be answered in turn.
         If answers.Count > 0 AndAlso answers(0).Key(dialog) Then
-            dialog.BeginInvoke(answers(0).Value, dialog)
+            Dim act As Action(Of Form) = answers(0).Value
+            dialog.BeginInvoke(New Action(Sub()
+                                              Try
+                                                  act(dialog)
+                                              Catch ex As Exception
+                                                  If failure Is Nothing Then failure = ex
+                                                  dialog.Hide()
+                                              End Try
+                                          End Sub))
             answers.RemoveAt(0)
             waited = 0
             Exit Sub
