@@ -322,7 +322,7 @@ Public Module PrintModule
     Public Sub loadhelp(ByVal page As String)
         Dim path As String = ""
         Try
-            path = System.IO.Path.Combine(Application.StartupPath, page)
+            path = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(GetType(PrintModule).Assembly.Location), page)
             If Not System.IO.File.Exists(path) Then
                 MsgBox("The help page " & page & " was not found." & vbCr & path, MsgBoxStyle.Exclamation, "Help")
                 Exit Sub

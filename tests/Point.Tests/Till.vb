@@ -30,13 +30,15 @@ Public Class Till
     End Property
 
     ''' <summary>
-    ''' A fresh data folder holding the sample shop; setup lets the test change it first.
+    ''' A fresh data folder holding the sample shop; setup lets the test change it first. Again
+    ''' starts the till once more on the folder of the last run.
     ''' </summary>
-    Public Shared Sub Run(ByVal body As Action, Optional ByVal setup As Action = Nothing)
-        Folder = Path.Combine(Path.GetTempPath(), "till" & Guid.NewGuid().ToString("N"))
-        CopyShop(Path.Combine(Path.GetDirectoryName(GetType(Till).Assembly.Location), "shop"), Folder)
+    Public Shared Sub Run(ByVal body As Action, Optional ByVal setup As Action = Nothing, Optional ByVal again As Boolean = False)
+        If Not again Then
+            Folder = Path.Combine(Path.GetTempPath(), "till" & Guid.NewGuid().ToString("N"))
+            CopyShop(Path.Combine(Path.GetDirectoryName(GetType(Till).Assembly.Location), "shop"), Folder)
+        End If
         Environment.CurrentDirectory = Folder
-        answers.Clear()
         Messages.Clear()
         failure = Nothing
         restart = 0
@@ -69,6 +71,7 @@ Public Class Till
         Catch ex As Exception
             If failure Is Nothing Then failure = ex
         Finally
+            answers.Clear()
             t.Stop()
             RemoveHandler Application.ThreadException, AddressOf ThreadFailed
             For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
