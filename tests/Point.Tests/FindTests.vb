@@ -63,6 +63,7 @@ Public Class FindTests
                      Assert.Equal("12", Trim(f.stocklabel.Text))
                      Assert.Equal("PAINT", Trim(f.GroupLabel.Text))
                      Assert.Equal("A6", Trim(f.binLabel.Text))
+                     Assert.EndsWith("Pictures\paint.png", f.PictureBox2.ImageLocation)
                  End Sub)
     End Sub
 
@@ -107,6 +108,12 @@ Public Class FindTests
                      f.m2.PerformClick()
                      Assert.Equal("Garden Hose", f.b1.Text)
                      Assert.Equal("Garden", f.filebox.Text)
+                     Till.Msg("OK")
+                     Till.InputBoxAnswer("HotKey Menu Button Change ", "Outdoor")
+                     GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.m3, {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
+                     Assert.Equal("Outdoor", f.m3.Text)
+                     Point.rwmod.loadone("hotkeys.fil", 0, 163, 25, hotln)
+                     Assert.Equal("Garden", Trim(hotkey0(163).finddata0))
                  End Sub)
     End Sub
 

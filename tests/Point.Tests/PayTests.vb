@@ -112,6 +112,63 @@ Public Class PayTests
                  End Sub, Sub() AllSetup0Book("0"))
     End Sub
 
+    Private Shared Sub Settings(ByVal change As Action)
+        loadone("posSetup1.fil", 0, 1, 17, posCompSetupln)
+        change()
+        saveone("posSetup1.fil", 0, 1, 17, posCompSetupln)
+    End Sub
+
+    <Fact>
+    Public Sub TheSettingsDecideWhatAPaidSaleLeaves()
+        Till.Run(Sub()
+                     Dim f As pointForm = Till.Main
+                     Till.Scan(f.scanBox, "TAPE")
+                     Till.Input("20")
+                     f.PayCashBut.PerformClick()
+                     loadInvoice("A", 1)
+                     Assert.Equal("P", IvTopRec0.Stat0)
+                     Assert.Equal("A1", Trim(IvTopRec0.invoiceNo0))
+                     Assert.Empty(Directory.GetFiles(Till.Folder, "Ar*.pos"))
+                     Assert.Empty(Directory.GetFiles(Till.Folder, "Takings*"))
+                     Assert.Empty(Directory.GetFiles(Till.Folder, "Ledger*"))
+                 End Sub, Sub() Settings(Sub()
+                                             posCompSetup0.AllToInvoicing0 = "1"
+                                             posCompSetup0.KeepArchives0 = "0"
+                                             posCompSetup0.KeepDaysTakings0 = "0"
+                                             posCompSetup0.logByInv0 = "0"
+                                         End Sub))
+    End Sub
+
+    <Fact>
+    Public Sub CashIsRoundedToFiveCents()
+        Till.Run(Sub()
+                     Dim f As pointForm = Till.Main
+                     Till.Click(f.PriceNxCk)
+                     Till.Input("10.02")
+                     Till.Scan(f.scanBox, "TAPE")
+                     Till.Input("20")
+                     f.PayCashBut.PerformClick()
+                     Assert.Equal(10, Val(IvTopRec0.invTotal0))
+                     Assert.Equal(Format(10, "c"), f.changeLabel.Text)
+                 End Sub, Sub() Settings(Sub() posCompSetup0.round0 = "1"))
+    End Sub
+
+    <Fact>
+    Public Sub EftposWithCashOutAddsTheCashOutLine()
+        Till.Run(Sub()
+                     Dim f As pointForm = Till.Main
+                     Till.Scan(f.scanBox, "TAPE")
+                     Till.Msg("Yes")
+                     Till.Input("20")
+                     PayPanel(Function(u) u.paidSaleBut)
+                     f.payEftBut.PerformClick()
+                     Assert.Equal(29.95, Val(IvTopRec0.invTotal0))
+                     Assert.Equal(20, Val(IvTopRec0.cashout0))
+                     Assert.Equal("- CASH OUT -", Trim(ivlist0(2).partnum0))
+                     Assert.Equal(Format(20, "c"), f.changeLabel.Text)
+                 End Sub, Sub() Settings(Sub() posCompSetup0.CashOutCk0 = "0"))
+    End Sub
+
     Private Shared Sub AllSetup0Book(ByVal perBook As String)
         loadone("AllSetup.fil", 0, 1, 6, 1024)
         AllSetup0.InvPerBook0 = perBook

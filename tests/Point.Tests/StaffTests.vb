@@ -29,6 +29,24 @@ Public Class StaffTests
     End Sub
 
     <Fact>
+    Public Sub LockedStaffNeedsThePinAndTheSaleAsksForStaff()
+        Till.Run(Sub()
+                     Dim f As pointForm = Till.Main
+                     Till.OnForm(Of PasswordForm)(Sub(p)
+                                                      p.pinBox.Text = "1234"
+                                                      p.okBut.PerformClick()
+                                                  End Sub)
+                     Till.Click(f.LockStaffCk)
+                     Assert.False(f.staffCk.Enabled)
+                     loadone("posSetup1.fil", 0, 1, 17, posCompSetupln)
+                     Assert.Equal("1", posCompSetup0.StaffLocked0)
+                     Till.OnForm(Of PasswordForm)(Sub(p) p.canBut.PerformClick())
+                     f.staffBut.PerformClick()
+                     Assert.True(f.scanPanel.Visible)
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TypingAStaffNameFindsIt()
         Till.Run(Sub()
                      Dim f As pointForm = Till.Main
