@@ -110,6 +110,37 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
+    Public Sub TheAmountsOwedShowWhenACustomerIsChanged()
+        Till.Run(Sub()
+                     Dim f As pointForm = Till.Main
+                     Till.Scan(f.scanBox, "CC00004")
+                     f.custdoneBut.PerformClick()
+                     Till.Scan(f.scanBox, "HAM1")
+                     Till.OnForm(Of utilform)(Sub(u)
+                                                  Till.Click(u.cashCk)
+                                                  u.onActBut.PerformClick()
+                                              End Sub)
+                     Till.Input("10")
+                     f.paywizBut.PerformClick()
+                     f.custBut.PerformClick()
+                     Till.OnForm(Of custForm)(Sub(c)
+                                                  Till.OnForm(Of custInputForm)(Sub(ci)
+                                                                                    Assert.Contains("14.95", ci.dueLabel.Text)
+                                                                                    ci.canBut.PerformClick()
+                                                                                End Sub)
+                                                  Pick(c, 4)
+                                                  c.changebut.PerformClick()
+                                                  c.exitbut.PerformClick()
+                                              End Sub)
+                     f.CustListBut.PerformClick()
+                     Assert.Equal(14.95D, Due(0))
+                     Assert.Equal(0D, overDue(0))
+                     loadone("ANamedata.bw1", 0, 4, 10, custln)
+                     Assert.Equal("0", custrec0.locktag0)
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheListSortsFindsAndRefines()
         Till.Run(Sub()
                      Dim f As pointForm = Till.Main

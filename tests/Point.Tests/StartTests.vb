@@ -11,6 +11,7 @@ Public Class StartTests
                      Assert.Equal(1, f.posmode)
                      Assert.Equal("Till 1", f.TillNumlabel.Text)
                      Assert.Contains("Sample Hardware", f.Text)
+                     Assert.EndsWith("Trial", f.Text)
                      Assert.Equal(50, f.salesCombo.Items.Count)
                      Assert.Equal("Manager", f.StaffLabel.Text)
                      Assert.Equal(8, temparayENDI)
