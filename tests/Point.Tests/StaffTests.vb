@@ -76,4 +76,20 @@ Public Class StaffTests
                  End Sub)
     End Sub
 
+    <Fact>
+    Public Sub TheNumberPadTypesItsDigitsInOrder()
+        Till.Run(Sub()
+                     Dim f As pointForm = Till.Main
+                     Till.Click(f.QtyNxCk)
+                     Till.OnForm(Of utilform)(Sub(u)
+                                                  Till.Press(u.ClearKey)
+                                                  Till.Press(u.ukey1)
+                                                  Till.Press(u.ukey2)
+                                                  u.okBut.PerformClick()
+                                              End Sub)
+                     Till.Scan(f.scanBox, "TAPE")
+                     Assert.Equal(12, Val(posBot0.posItem0(0).Qty0))
+                 End Sub)
+    End Sub
+
 End Class
