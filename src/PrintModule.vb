@@ -358,11 +358,7 @@ Public Module PrintModule
     ''' </summary>
     Public Sub PUP(ByVal code As String, ByRef d As Integer, ByVal program As Integer)
         d = 0
-        Try
-            If Not pointForm.Text.EndsWith(" - Trial") Then pointForm.Text = pointForm.Text & " - Trial"
-        Catch
-            ' No till window (yet): nothing to show.
-        End Try
+        If Not pointForm.Text.EndsWith(" - Trial") Then pointForm.Text = pointForm.Text & " - Trial"
     End Sub
 #End Region
 
