@@ -14,7 +14,14 @@ Partial Public Class listForm
 
     ' The archive files of this month, e.g. Artop07-25.pos, as saveArchive names them.
     Private Function archiveName(ByVal part As String) As String
-        Return NetPath & part & datemonth0 & "-" & Mid(dateyear0, 3, 2) & ".pos"
+        Return part & datemonth0 & "-" & Mid(dateyear0, 3, 2) & ".pos"
+    End Function
+
+    ' The number of records of an archive file; 0 when there is none.
+    Private Function archiveCount(ByVal part As String, ByVal recLen As Integer) As Integer
+        Dim endi As Integer
+        loadone(archiveName(part), endi, 0, 0, recLen)
+        Return endi
     End Function
 
     Private Sub filllist()
@@ -27,10 +34,10 @@ Partial Public Class listForm
             chooseBut.Text = "Print"
             Dim top As posTopType = blankrec(New posTopType)
             Dim fn As Integer
-            If System.IO.File.Exists(archiveName("Artop")) Then
-                endi = FileLen(archiveName("Artop")) \ postopln
+            endi = archiveCount("Artop", postopln)
+            If endi > 0 Then
                 fn = FreeFile()
-                FileOpen(fn, archiveName("Artop"), OpenMode.Random, OpenAccess.Read, OpenShare.Shared, postopln)
+                FileOpen(fn, NetPath & archiveName("Artop"), OpenMode.Random, OpenAccess.Read, OpenShare.Shared, postopln)
                 Try
                     For n = 1 To endi
                         FileGet(fn, top, n)
@@ -117,19 +124,16 @@ Partial Public Class listForm
         Dim top As posTopType = blankrec(New posTopType)
         Dim bot As posBotType = blankrec(New posBotType)
         Dim fn As Integer
-        If Not System.IO.File.Exists(archiveName("Artop")) Then Beep() : Exit Sub
-        If n > FileLen(archiveName("Artop")) \ postopln Then Beep() : Exit Sub
+        If n > archiveCount("Artop", postopln) Then Beep() : Exit Sub
         fn = FreeFile()
-        FileOpen(fn, archiveName("Artop"), OpenMode.Random, OpenAccess.Read, OpenShare.Shared, postopln)
+        FileOpen(fn, NetPath & archiveName("Artop"), OpenMode.Random, OpenAccess.Read, OpenShare.Shared, postopln)
         FileGet(fn, top, n)
         FileClose(fn)
-        If System.IO.File.Exists(archiveName("Arbot")) Then
-            If n <= FileLen(archiveName("Arbot")) \ posbotln Then
-                fn = FreeFile()
-                FileOpen(fn, archiveName("Arbot"), OpenMode.Random, OpenAccess.Read, OpenShare.Shared, posbotln)
-                FileGet(fn, bot, n)
-                FileClose(fn)
-            End If
+        If n <= archiveCount("Arbot", posbotln) Then
+            fn = FreeFile()
+            FileOpen(fn, NetPath & archiveName("Arbot"), OpenMode.Random, OpenAccess.Read, OpenShare.Shared, posbotln)
+            FileGet(fn, bot, n)
+            FileClose(fn)
         End If
         loadPosToInvoicingREC(top, bot)
         pointForm.PrintInvType()
