@@ -390,7 +390,7 @@ Partial Public Class pointForm
         tax = GettaxonsubF(sell, ivTotAmt - ivcashout, ivTotTax)
 
 
-        tax = (sell - tax) / tax
+        If tax <> 0 Then tax = (sell - tax) / tax
         cleanposbot(posBot0.posItem0(botrecnum))
         posBot0.posItem0(botrecnum).recordNum0 = Space(5)
         posBot0.posItem0(botrecnum).linkQty0 = Space(6)

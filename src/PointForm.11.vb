@@ -160,6 +160,8 @@ Partial Public Class pointForm
         ' old snapshot (last argument 1), then with the current line (last argument 0).
         If Val(posBot0.posItem0(lastRec).Sell0) <> Val(lastposline0.Sell0) _
         Or Val(posBot0.posItem0(lastRec).Qty0) <> Val(lastposline0.Qty0) Then
+            ' A linked line keeps linkQty0 at its qty times the pack's LinkPartQut0.
+            If Trim(lastposline0.linkQty0) <> "" And Val(lastposline0.Qty0) <> 0 Then posBot0.posItem0(lastRec).linkQty0 = (Val(lastposline0.linkQty0) * Val(posBot0.posItem0(lastRec).Qty0) / Val(lastposline0.Qty0)).ToString.PadRight(6)
             AdjustStockAndSales(0, lastposline0, "N", CInt(Val(PosTop0.month0)), CInt(Val(PosTop0.year0)), 1)
             AdjustStockAndSales(0, posBot0.posItem0(lastRec), "N", CInt(Val(PosTop0.month0)), CInt(Val(PosTop0.year0)), 0)
         End If

@@ -266,8 +266,8 @@ WriteToPosline:
 
         If Trim(partrec0.LinkPartrecnum0) <> "" Then
             posBot0.posItem0(botrecnum).recordNum0 = Trim(partrec0.LinkPartrecnum0).PadRight(5)
-            ' Each add adds one LinkPartQut0 to linkQty0.
-            posBot0.posItem0(botrecnum).linkQty0 = (Val(posBot0.posItem0(botrecnum).linkQty0) + Val(partrec0.LinkPartQut0)).ToString.PadRight(6)
+            ' Each add adds qty times LinkPartQut0 to linkQty0.
+            posBot0.posItem0(botrecnum).linkQty0 = (Val(posBot0.posItem0(botrecnum).linkQty0) + CDbl(qty) * Val(partrec0.LinkPartQut0)).ToString.PadRight(6)
         Else
             posBot0.posItem0(botrecnum).recordNum0 = Trim(partrec0.recordNum0).PadRight(5)
             posBot0.posItem0(botrecnum).linkQty0 = Space(6)

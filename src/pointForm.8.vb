@@ -439,8 +439,8 @@ skipDrawL:
             P = 0
         End If
 SkipPay:
-        resetpos()
         Me.Enabled = True
+        resetpos()
         Me.Show()
         Me.BringToFront()
     End Sub

@@ -395,6 +395,9 @@ Partial Public Class pointForm
             Next
         End If
         resetpos()
+        taxtotLabel.Text = "0.00"
+        GtotLabel.Text = ""
+        changeLabel.Text = ""
     End Sub
 
     ''' <summary>
@@ -403,8 +406,13 @@ Partial Public Class pointForm
     ''' </summary>
     Private Sub onholdbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles onholdbut.Click
         Dim holdfile As String
+        Dim stamp As Date = Now
         If Val(PosTop0.total0) <> 0 Then
-            holdfile = "Hold" & Format(Now, "MMddHHmmss") & ".h" & Format(Val(computer), "00")
+            ' A second hold within the same second takes the next free second.
+            Do
+                holdfile = "Hold" & Format(stamp, "MMddHHmmss") & ".h" & Format(Val(computer), "00")
+                stamp = stamp.AddSeconds(1)
+            Loop While System.IO.File.Exists(NetPath & holdfile)
             saveone(holdfile, 1, 1, 27, posbotln)
             saveone(holdfile, 1, 2, 28, posbotln)
             resetpos()

@@ -57,6 +57,20 @@ Public Class EditTests
     End Sub
 
     <Fact>
+    Public Sub AZeroPercentDiscountWritesAZeroDiscountLine()
+        Till.Run(Sub()
+                     Dim f As pointForm = Till.Main
+                     Till.Scan(f.scanBox, "HAM1")
+                     Till.Input("0")
+                     f.discountTotBut.PerformClick()
+                     Assert.Equal("- Discount", Trim(posBot0.posItem0(1).partnum0))
+                     Assert.Equal(0, Val(posBot0.posItem0(1).Sell0))
+                     Assert.Equal(0, Val(posBot0.posItem0(1).tax0))
+                     Assert.Equal("24.95", Trim(PosTop0.total0))
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ANewRateRepricesTheLines()
         Till.Run(Sub()
                      Dim f As pointForm = Till.Main
@@ -82,6 +96,7 @@ Public Class EditTests
                      Till.Msg("Yes")
                      f.AbortBut.PerformClick()
                      Assert.Equal(0, Val(PosTop0.total0))
+                     Assert.Equal("", f.GtotLabel.Text)
                      Assert.Equal("", Trim(posBot0.posItem0(0).partnum0))
                      Assert.Equal(25, ScanTests.Stock("Main.Pbf", 1))
                      Assert.Equal(5000, ScanTests.Stock("Main.Pbf", 4))

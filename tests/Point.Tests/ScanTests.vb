@@ -73,13 +73,23 @@ Public Class ScanTests
     End Sub
 
     <Fact>
-    Public Sub ALinkedPartTakesTheStockOfItsLink()
+    Public Sub ALinkedPartTakesTheStockOfItsLinkByTheQuantity()
         Till.Run(Sub()
                      Dim f As pointForm = Till.Main
                      Till.Scan(f.scanBox, "NAIL10")
                      Assert.Equal("NAIL10", Trim(posBot0.posItem0(0).partnum0))
                      Assert.Equal(4, Val(posBot0.posItem0(0).recordNum0))
                      Assert.Equal(4990, Stock("Main.Pbf", 4))
+                     Till.Click(f.QtyNxCk)
+                     Till.Input("3")
+                     Till.Scan(f.scanBox, "NAIL10")
+                     Assert.Equal(4, Val(posBot0.posItem0(0).Qty0))
+                     Assert.Equal(4960, Stock("Main.Pbf", 4))
+                     Till.Enter(f.QtyBox1)
+                     f.QtyBox1.Text = "2"
+                     Till.Leave(f.QtyBox1)
+                     Till.Key(f.QtyBox1, Keys.Enter)
+                     Assert.Equal(4980, Stock("Main.Pbf", 4))
                  End Sub)
     End Sub
 

@@ -47,6 +47,20 @@ Public Class StaffTests
     End Sub
 
     <Fact>
+    Public Sub WithTheAskBoxTickedTheSaleAfterAPaidSaleAsksForStaff()
+        Till.Run(Sub()
+                     Dim f As pointForm = Till.Main
+                     f.staffBut.PerformClick()
+                     Till.Click(f.staffCk)
+                     f.staffOKBut.PerformClick()
+                     Till.Scan(f.scanBox, "HAM1")
+                     Till.Input("50")
+                     f.PayCashBut.PerformClick()
+                     Assert.True(f.staffPanel.Visible)
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TypingAStaffNameFindsIt()
         Till.Run(Sub()
                      Dim f As pointForm = Till.Main
