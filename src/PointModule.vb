@@ -492,12 +492,14 @@ Public Module PointModule
     End Function
 
     ''' <summary>
-    ''' Puts key into text at the 0-based caret position pos; length is the text's length.
+    ''' Puts key into text at the 0-based caret position pos; length is the text's length. pos is
+    ''' left after the key, where the caller puts the caret back.
     ''' </summary>
-    Public Function edittext(ByVal text As String, ByVal key As String, ByVal pos As Integer, ByVal length As Integer) As String
+    Public Function edittext(ByVal text As String, ByVal key As String, ByRef pos As Integer, ByVal length As Integer) As String
         If pos < 0 Then pos = 0
         If pos > length Then pos = length
-        Return Mid(text, 1, pos) & key & Mid(text, pos + 1)
+        edittext = Mid(text, 1, pos) & key & Mid(text, pos + 1)
+        pos = pos + Len(key)
     End Function
 
     Public Sub loaddate()

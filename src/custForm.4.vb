@@ -371,7 +371,7 @@ Partial Public Class custForm
         Eboxtext.Text = edittext(Eboxtext.Text, sender.text, po, Eboxtext.Text.Length)
         ' Focus goes back to the target box so the caret stays visible after a touch key.
         Eboxtext.Select()
-        Eboxtext.SelectionStart = po + Len(sender.text)
+        Eboxtext.SelectionStart = po
     End Sub
 
     Private Sub capskey_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles capskey.MouseDown
@@ -529,7 +529,7 @@ Partial Public Class custForm
         ' position.
         Eboxtext.Text = edittext(Eboxtext.Text, " ", po, Eboxtext.Text.Length)
         Eboxtext.Select()
-        Eboxtext.SelectionStart = po + 1
+        Eboxtext.SelectionStart = po
     End Sub
 
     Private Sub enter_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles enterKey.MouseDown

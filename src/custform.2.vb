@@ -61,6 +61,8 @@ Partial Public Class custForm
         listPanel.Enabled = True
         custlist.Focus()
         Timer1.Enabled = True
+        ' Mono sends no Paint while the docked panels cover the form, so a waiting add is queued.
+        BeginInvoke(New PaintEventHandler(AddressOf custForm_Paint), Me, Nothing)
     End Sub
 
    

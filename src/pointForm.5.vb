@@ -75,7 +75,7 @@ Partial Public Class pointForm
         box.Text = edittext(box.Text, sender.text, po, box.Text.Length)
         ' Focus goes back to the box, with the caret after the new character.
         box.Select()
-        box.SelectionStart = po + Len(sender.text)
+        box.SelectionStart = po
         keyboardTyped(box)
     End Sub
 
@@ -245,7 +245,7 @@ Partial Public Class pointForm
         ' The same steps as the letter keys, inserting a space at the saved caret position.
         box.Text = edittext(box.Text, " ", po, box.Text.Length)
         box.Select()
-        box.SelectionStart = po + 1
+        box.SelectionStart = po
         keyboardTyped(box)
     End Sub
 

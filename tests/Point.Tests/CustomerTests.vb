@@ -52,8 +52,6 @@ Public Class CustomerTests
         Till.Run(Sub()
                      Dim f As pointForm = Till.Main
                      f.custBut.PerformClick()
-                     ' The list opens straight into the new customer when it is first painted.
-                     Till.OnForm(Of custForm)(Sub(c) c.Refresh())
                      Till.OnForm(Of custInputForm)(Sub(ci)
                                                        ci.nameBox.Text = "Jones"
                                                        ci.phBox.Text = "5555 6000"
