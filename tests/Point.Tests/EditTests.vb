@@ -39,7 +39,7 @@ Public Class EditTests
     End Sub
 
     <Fact>
-    Public Sub ANewTotalAddsASurchargeLineAtTheSalesTaxRate()
+    Public Sub ANewTotalAddsASurchargeAndADiscountTakesThePercentOff()
         Till.Run(Sub()
                      Dim f As pointForm = Till.Main
                      Till.Scan(f.scanBox, "HAM1")
@@ -53,20 +53,13 @@ Public Class EditTests
                      f.discountTotBut.PerformClick()
                      Assert.Equal("- Discount", Trim(posBot0.posItem0(2).partnum0))
                      Assert.Equal("90.00", Trim(PosTop0.total0))
-                 End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub AZeroPercentDiscountWritesAZeroDiscountLine()
-        Till.Run(Sub()
-                     Dim f As pointForm = Till.Main
-                     Till.Scan(f.scanBox, "HAM1")
+                     ' A 0 % discount writes a zero Discount line without tax.
                      Till.Input("0")
                      f.discountTotBut.PerformClick()
-                     Assert.Equal("- Discount", Trim(posBot0.posItem0(1).partnum0))
-                     Assert.Equal(0, Val(posBot0.posItem0(1).Sell0))
-                     Assert.Equal(0, Val(posBot0.posItem0(1).tax0))
-                     Assert.Equal("24.95", Trim(PosTop0.total0))
+                     Assert.Equal("- Discount", Trim(posBot0.posItem0(3).partnum0))
+                     Assert.Equal(0, Val(posBot0.posItem0(3).Sell0))
+                     Assert.Equal(0, Val(posBot0.posItem0(3).tax0))
+                     Assert.Equal("90.00", Trim(PosTop0.total0))
                  End Sub)
     End Sub
 
