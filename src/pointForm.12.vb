@@ -375,6 +375,7 @@ Partial Public Class pointForm
 
                 Next
                 fillboxs()
+                saveone("Curbot" & computer & ".pos", 1, 1, 27, posbotln)
             End If
         Else
             ' Unchecking only removes the highlight and does not reprice.
@@ -401,6 +402,7 @@ Partial Public Class pointForm
 
                 Next
                 fillboxs()
+                saveone("Curbot" & computer & ".pos", 1, 1, 27, posbotln)
             End If
         Else
             TradeCk.BackgroundImage = Nothing

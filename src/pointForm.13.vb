@@ -27,6 +27,7 @@ Partial Public Class pointForm
                     End If
                 Next
                 fillboxs()
+                rwmod.saveone("Curbot" & computer & ".pos", 1, 1, 27, posbotln)
             End If
         Else
             bulkCk.BackgroundImage = Nothing
@@ -54,6 +55,7 @@ Partial Public Class pointForm
                 Next
 
                 fillboxs()
+                rwmod.saveone("Curbot" & computer & ".pos", 1, 1, 27, posbotln)
             End If
         Else
             WholeCk.BackgroundImage = Nothing

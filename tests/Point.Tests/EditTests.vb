@@ -73,6 +73,8 @@ Public Class EditTests
                      Till.Click(f.WholeCk)
                      Assert.Equal(20, Val(posBot0.posItem0(0).Sell0))
                      Assert.Equal("20.00", Trim(PosTop0.total0))
+                     loadone("Curbot1.pos", 0, 1, 27, posbotln)
+                     Assert.Equal(20, Val(posBot0.posItem0(0).Sell0))
                  End Sub)
     End Sub
 
