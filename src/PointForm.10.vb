@@ -148,7 +148,7 @@ Partial Public Class pointForm
         ' A line counts as used if it has a part number or name, or a nonzero cost or sell. Only a
         ' line failing all four tests is blank.
         While Trim(posBot0.posItem0(botrecnum).partnum0) <> "" Or Trim(posBot0.posItem0(botrecnum).partname0) <> "" Or Val(posBot0.posItem0(botrecnum).cost0) <> 0 Or Val(posBot0.posItem0(botrecnum).Sell0) <> 0
-            If botrecnum < 80 Then
+            If botrecnum < 79 Then
                 botrecnum = botrecnum + 1
             Else
                 MsgBox("BW did not find a blank line on this Invoice or Invoice full" & vbCr & "Part Payment Note Will not be placed on Invoice!", MsgBoxStyle.Exclamation, "Part Payment")
@@ -189,7 +189,7 @@ Partial Public Class pointForm
 
         ' The cursor moves past the new note to the next blank line, ready for the next entry.
         While Trim(posBot0.posItem0(botrecnum).partnum0) <> "" Or Trim(posBot0.posItem0(botrecnum).partname0) <> "" Or Val(posBot0.posItem0(botrecnum).cost0) <> 0 Or Val(posBot0.posItem0(botrecnum).Sell0) <> 0
-            If botrecnum < 80 Then
+            If botrecnum < 79 Then
                 botrecnum = botrecnum + 1
             Else
                 fillboxs()

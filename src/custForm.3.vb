@@ -560,13 +560,13 @@ L0:
             csort = 1
             custlist.Columns.Item(csort).Text = "*" & custlist.Columns.Item(csort).Text
 
-            custlistindex = custlist.FocusedItem.Index
-
             If custlist.Items.Count < 1 Then
                 Beep()
 
                 Exit Sub
             End If
+
+            custlistindex = custlist.FocusedItem.Index
             custlistindex = custlist.FocusedItem.Index
             custlistnum = custlistindex + 1
 

@@ -171,12 +171,14 @@ Partial Public Class custForm
             toplabel.Text = "CUSTOMER FIND MODE"
             exitbut.Text = "E&xit Find"
             exitbut.BackColor = Color.Coral
-            ' The find modes start at index 2, so record 1 never appears in find results. Only the
-            ' unfiltered list (mode 0, from index 1) shows it.
-            For I = 2 To custendm
+            ' A find starts the full list at index 2, so record 1 never appears in its results; a
+            ' refine (subfind 1) starts the earlier results at index 1. Only the unfiltered list
+            ' (mode 0, from index 1) shows record 1.
+            For I = 2 - subfind To custendm
                 ' FindLett is a set of allowed first letters. For example, "ABM" keeps names
-                ' starting with A, B or M. Both sides are upper-cased, so case is ignored.
-                If InStr(FindLett, UCase(Mid(findaray0(I).name0, 1, 1))) > 0 Then
+                ' starting with A, B or M. Both sides are upper-cased, so case is ignored. A blank
+                ' name has no first letter and is left out.
+                If Trim(findaray0(I).name0) <> "" And InStr(FindLett, UCase(Mid(findaray0(I).name0, 1, 1))) > 0 Then
                     If InStr(UCase(GetDataStringf(I)), FindText) > 0 Then
                         custtempendi = custtempendi + 1
                         custtemparay0(custtempendi) = findaray0(I)
@@ -191,7 +193,7 @@ Partial Public Class custForm
             exitbut.Text = "E&xit Find"
             exitbut.BackColor = Color.OrangeRed
 
-            For I = 2 To custendm
+            For I = 2 - subfind To custendm
                 If Trim(findaray0(I).name0) <> "" Then
                     If InStr(UCase(GetDataStringf(I)), FindText) > 0 Then
                         custtempendi = custtempendi + 1
@@ -206,8 +208,8 @@ Partial Public Class custForm
             toplabel.Text = "FIND MODE"
             exitbut.Text = "E&xit Find"
             exitbut.BackColor = Color.Coral
-            For I = 2 To custendm
-                If InStr(FindLett, UCase(Mid(findaray0(I).name0, 1, 1))) > 0 Then
+            For I = 2 - subfind To custendm
+                If Trim(findaray0(I).name0) <> "" And InStr(FindLett, UCase(Mid(findaray0(I).name0, 1, 1))) > 0 Then
                     custtempendi = custtempendi + 1
                     custtemparay0(custtempendi) = findaray0(I)
                 End If

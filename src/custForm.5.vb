@@ -50,10 +50,10 @@ Ljump2:
       Else
         Beep()
         keysfind = ""
-        ' Putting pkey back raises TextChanged again if the text changes; repeat = 1 makes a
-        ' second miss beep and stop instead of retrying.
-        hiddenTextBox.Text = pkey
+        ' Putting pkey back raises TextChanged again if the text changes; repeat = 1, set first,
+        ' makes a second miss beep and stop instead of retrying.
         repeat = 1
+        hiddenTextBox.Text = pkey
         GoTo Ljump1
       End If
     End If

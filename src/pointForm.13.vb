@@ -99,6 +99,7 @@ Partial Public Class pointForm
 
     Private Sub saveUserBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveUserBut.Click
         H = salesCombo.SelectedIndex   'use order to save data
+        If H = -1 Then Beep() : Exit Sub
 
         ' The file is reloaded first so that only user0 changes and the other setup fields on disk
         ' are kept.
@@ -531,7 +532,7 @@ Partial Public Class pointForm
             Exit Sub
         End If
         keysfind = keysfind & e.KeyChar
-        If Not Mid(UCase(parttemp0(I).partnum0), 1, Len(keysfind)) = UCase(keysfind) Then 'if past last
+        If Not Mid(UCase(parttemp0(plistnum).partnum0), 1, Len(keysfind)) = UCase(keysfind) Then 'if past last
             For I = 1 To temparayENDI
                 If Mid(UCase(parttemp0(I).partnum0), 1, Len(keysfind)) = UCase(keysfind) Then
                     plistnum = I

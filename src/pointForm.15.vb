@@ -18,10 +18,10 @@ Partial Public Class pointForm
         End If
 
         ' A line counts as used when any of part number, name, cost or sell is set. The search
-        ' stops at index 80.
+        ' stops at the last line, index 79.
         If Trim(posBot0.posItem0(botrecnum).partnum0) <> "" Or Trim(posBot0.posItem0(botrecnum).partname0) <> "" Or Val(posBot0.posItem0(botrecnum).cost0) <> 0 Or Val(posBot0.posItem0(botrecnum).Sell0) <> 0 Then
             Do
-                If botrecnum >= 80 Then
+                If botrecnum >= 79 Then
                     MsgBox("BW did not find a blank line on this Invoice or Invoice full", MsgBoxStyle.OkOnly)
                     Exit Sub
                 End If
@@ -43,11 +43,12 @@ SetQutLoop:
                 HotKeyPanel.Visible = False
                 keyPanel.Visible = False
                 If posCompSetup0.Isoundoff0 <> "1" Then
-                    ' From here on, errors in the rest of this procedure are skipped, so a missing
-                    ' sound file does not stop the sale.
+                    ' Only a failure of the sound itself is skipped, so a missing sound file does
+                    ' not stop the sale.
                     On Error Resume Next
                     Dim player As New System.Media.SoundPlayer("posqut.wav")
                     player.Play()
+                    On Error GoTo 0
                 End If
                 utilform.inputPanel.BackgroundImage = My.Resources.yelbacklt
                 utilform.ExTaxKey.Visible = False
@@ -64,6 +65,7 @@ SetQutLoop:
                     Beep()
                     MsgBox("Quantity to big! " & qty.ToString, MsgBoxStyle.Critical, "QUANTITY ERROR")
                     qty = 0
+                    J = 1 : GoTo SetQutLoop
                 End If
                 ' A blank answer abandons the add and leaves the line empty.
                 If Trim(Rub) = "" Then
@@ -99,6 +101,7 @@ SetQutLoop:
                     On Error Resume Next
                     Dim player As New System.Media.SoundPlayer("posprice.wav")
                     player.Play()
+                    On Error GoTo 0
                 End If
                 HotKeyPanel.Visible = False
                 keyPanel.Visible = False
@@ -241,6 +244,7 @@ StockInvoice:
                     On Error Resume Next
                     Dim player As New System.Media.SoundPlayer("posrep.wav")
                     player.Play()
+                    On Error GoTo 0
                 End If
                 ' With DCollateCk ticked a match is ignored and the item goes onto the blank line
                 ' found earlier.
@@ -256,6 +260,7 @@ StockInvoice:
             On Error Resume Next
             Dim player As New System.Media.SoundPlayer("posdone.wav")
             player.Play()
+            On Error GoTo 0
         End If
 CleanPosline:
 
@@ -318,9 +323,9 @@ WriteToPosline:
         DisNCk.Checked = False
 
 scanIncr:
-        ' Moves to the next blank line; when none is left before 80 the invoice is retotalled and
-        ' opened for editing.
-        If botrecnum >= 80 Then
+        ' Moves to the next blank line; at the last line, 79, the invoice is retotalled and opened
+        ' for editing.
+        If botrecnum >= 79 Then
             editRetotal(1)
             fillboxs()
             editBut_Click(Nothing, Nothing)

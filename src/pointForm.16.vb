@@ -14,11 +14,11 @@ Partial Public Class pointForm
             custrecnum = 1
             If posCompSetup0.Isoundoff0 <> "1" Then
                 Dim my As SoundPlayer
-                ' Once executed, On Error Resume Next stays in force for the rest of this
-                ' procedure, so later failures in this Sub are passed over too.
+                ' Only a failure of the sound itself is passed over.
                 On Error Resume Next
                 my = New SoundPlayer("POSnot.WAV")
                 my.Play()
+                On Error GoTo 0
             Else
                 Beep()
             End If
@@ -91,6 +91,7 @@ Partial Public Class pointForm
                     On Error Resume Next
                     my = New SoundPlayer("posdone.wav")
                     my.Play()
+                    On Error GoTo 0
                 End If
                 AddPartToInv()
                 keysfind = ""
@@ -137,6 +138,7 @@ Partial Public Class pointForm
                     On Error Resume Next
                     my = New SoundPlayer("posdone.wav")
                     my.Play()
+                    On Error GoTo 0
                 End If
                 AddPartToInv()
             End If
@@ -368,7 +370,9 @@ Partial Public Class pointForm
             Else
                 hotkey0(CNT).finddata0 = Trim$(filebox.Text)
             End If
-            hotkey0(CNT).caption0 = InputBox("Enter the Caption for this menu button", "HotKey Menu Button Change ", Trim$(hotkey0(CNT).caption0))
+            ' InputBox returns "" on Cancel, which leaves the caption unchanged.
+            Rub = InputBox("Enter the Caption for this menu button", "HotKey Menu Button Change ", Trim$(hotkey0(CNT).caption0))
+            If Not Rub = "" Then hotkey0(CNT).caption0 = Rub
             ' The hotkey record is written straight to hotkeys.fil, so the change survives a
             ' restart.
             saveone("hotkeys.fil", 0, CNT, 25, hotln)
@@ -387,10 +391,11 @@ Partial Public Class pointForm
     End Sub
 
     Private Sub tmaxbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmaxbut.Click
-        ' The form is only enlarged. If either side is too small, both are set to 1024 x 730.
+        ' The form is only enlarged. A side shorter than 1024 x 730 is raised to it, and a longer
+        ' side keeps its size.
         If Me.Height < 730 Or Me.Width < 1024 Then
-            Me.Height = 730
-            Me.Width = 1024
+            Me.Height = Math.Max(Me.Height, 730)
+            Me.Width = Math.Max(Me.Width, 1024)
         End If
         If posmode = 1 Then scanBox.Select()
         If posmode = 3 Then findbox.Select()

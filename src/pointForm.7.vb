@@ -305,6 +305,9 @@ Partial Public Class pointForm
             editokBut.Visible = False
             rwmod.saveone("Curbot" & computer & ".pos", 1, 1, 27, posbotln)
         End If
+        If posmode = 5 Then
+            savecustname()
+        End If
 
         keyPanel.Visible = True
         hotkeyshow.Visible = False

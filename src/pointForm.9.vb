@@ -45,20 +45,24 @@ Partial Public Class pointForm
 
     ''' <summary>
     ''' Rounds itot to the nearest five cents from its cents digit and returns in r the adjustment
-    ''' applied, e.g. 12.37 becomes 12.35 (r = -0.02) and 12.38 becomes 12.40 (r = +0.02).
+    ''' applied, e.g. 12.37 becomes 12.35 (r = -0.02), 12.38 becomes 12.40 (r = +0.02) and -12.37
+    ''' becomes -12.35 (r = +0.02).
     ''' </summary>
     Private Sub payRound(ByRef itot As Decimal, ByRef r As Decimal)
         Dim origTot As Decimal
         origTot = itot
-        A = Format(itot, "0.00")
+        ' The size of the total is rounded; a negative total (a refund) gets its sign back below.
+        A = Format(Math.Abs(itot), "0.00")
         ' Only the last digit of the two-decimal text counts, so any fraction below a cent is
-        ' settled by Format first.
+        ' settled by Format first, and the total is taken from that text.
+        itot = CDec(A)
         r = Val(Strings.Right(A, 1)) / 100
 
         If r < 0.03 Then itot = itot - r
         ' Digits 3 to 7 go to the five, e.g. 12.33 becomes 12.35.
         If r > 0.02 And r < 0.08 Then itot = itot - r + 0.05
         If r > 0.07 Then itot = itot - r + 0.1
+        If origTot < 0 Then itot = -itot
         ' r is rewritten as the net change so callers can show or post the rounding amount.
         r = itot - origTot
     End Sub

@@ -198,7 +198,8 @@ Public Class utilform
         If TextBox.SelectedText.Length > 0 Then TextBox.Text = TextBox.Text.Remove(TextBox.SelectionStart, TextBox.SelectedText.Length)
         TextBox.Text = edittext(TextBox.Text, sender.text, index, TextBox.Text.Length)
         TextBox.Select()
-        ' Setting Text moves the caret to 0, so the caret is put back at the saved index.
+        ' Setting Text moves the caret to 0, so the caret is put back after the key, where edittext
+        ' left index.
         TextBox.SelectionStart = index
 
     End Sub

@@ -155,9 +155,15 @@ Public Class CustomerTests
                                                   c.findOkBut.PerformClick()
                                                   Assert.Equal(2, custtempendi)
                                                   c.findBut.PerformClick()
-                                                  c.findLetBox.Text = "G"
+                                                  c.findLetBox.Text = "S"
                                                   c.SubFindBut.PerformClick()
-                                                  Assert.Equal("Green", Names(c))
+                                                  Assert.Equal("Smith", Names(c))
+                                                  ' A letter typed on an empty list sorted by another column beeps.
+                                                  c.findBut.PerformClick()
+                                                  c.findTextBox.Text = "nowhere"
+                                                  c.findOkBut.PerformClick()
+                                                  Assert.Equal(0, c.custlist.Items.Count)
+                                                  GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c.custlist, {New KeyPressEventArgs("s"c)})
                                                   c.exitbut.PerformClick()
                                                   Assert.Equal(4, custtempendi)
                                                   c.exitbut.PerformClick()

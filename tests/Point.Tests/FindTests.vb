@@ -53,6 +53,23 @@ Public Class FindTests
     End Sub
 
     <Fact>
+    Public Sub TypingInTheStockListGoesToThePartItBegins()
+        Till.Run(Sub()
+                     Dim f As pointForm = Till.Main
+                     Dim type As Action(Of Char) = Sub(ch) GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.PartsList, {New KeyPressEventArgs(ch)})
+                     f.findBut.PerformClick()
+                     type("s"c)
+                     Assert.Equal("SCR10", Trim(parttemp0(f.PartsList.FocusedItem.Index + 1).partnum0))
+                     ' Another part is clicked and Backspace starts the typing afresh.
+                     f.PartsList.Items(0).Focused = True
+                     GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.PartsList, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                     type(ChrW(8))
+                     type("s"c)
+                     Assert.Equal("SCR10", Trim(parttemp0(f.PartsList.FocusedItem.Index + 1).partnum0))
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ThePartDetailsShowAfterTheListSettles()
         Till.Run(Sub()
                      Dim f As pointForm = Till.Main

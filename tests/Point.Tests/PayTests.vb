@@ -67,6 +67,35 @@ Public Class PayTests
     End Sub
 
     <Fact>
+    Public Sub ThePartPaymentNoteTakesTheLastLineAndAFullSaleGoesWithoutIt()
+        Till.Run(Sub()
+                     Dim f As pointForm = Till.Main
+                     For Each lines As Integer In {79, 80}
+                         Till.Scan(f.scanBox, "CC00004")
+                         f.custdoneBut.PerformClick()
+                         If Not f.DCollateCk.Checked Then Till.Click(f.DCollateCk)
+                         For n As Integer = 1 To lines
+                             Till.Scan(f.scanBox, "TAPE")
+                         Next
+                         If lines = 80 Then
+                             ' The 80th line fills the sale, which opens for editing.
+                             Assert.Equal(4, f.posmode)
+                             f.editokBut.PerformClick()
+                         End If
+                         PayPanel(Function(u) u.onActBut, Function(u) u.cashCk)
+                         Till.Input("10")
+                         If lines = 80 Then Till.Msg("OK")
+                         f.paywizBut.PerformClick()
+                     Next
+                     loadInvoice("A", 1)
+                     Assert.Equal("*PART PAID*", Trim(ivlist0(80).partnum0))
+                     loadInvoice("A", 2)
+                     Assert.Equal("TAPE", Trim(ivlist0(80).partnum0))
+                     Assert.Contains("Part Payment Note Will not be placed", Till.Messages(0))
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ALayByTakesTheNextNumberOfTheBook()
         Till.Run(Sub()
                      Dim f As pointForm = Till.Main
@@ -150,6 +179,13 @@ Public Class PayTests
                      f.PayCashBut.PerformClick()
                      Assert.Equal(10, Val(IvTopRec0.invTotal0))
                      Assert.Equal(Format(10, "c"), f.changeLabel.Text)
+                     ' A refund rounds towards the same five cents, -10.03 to -10.05.
+                     Till.Click(f.PriceNxCk)
+                     Till.Input("-10.03")
+                     Till.Scan(f.scanBox, "TAPE")
+                     Till.Input("-10.05")
+                     f.PayCashBut.PerformClick()
+                     Assert.Equal(-10.05, Val(IvTopRec0.invTotal0))
                  End Sub, Sub() Settings(Sub() posCompSetup0.round0 = "1"))
     End Sub
 
