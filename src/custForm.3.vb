@@ -565,8 +565,6 @@ L0:
 
                 Exit Sub
             End If
-
-            custlistindex = custlist.FocusedItem.Index
             custlistindex = custlist.FocusedItem.Index
             custlistnum = custlistindex + 1
 
