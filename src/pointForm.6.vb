@@ -6,8 +6,8 @@ Partial Public Class pointForm
     Sub pointForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
-        Dim temp1 As FileInfo
-        Dim temp2 As FileInfo
+        Dim curbotFile As FileInfo
+        Dim setupFile As FileInfo
 
         Me.Cursor = Cursors.WaitCursor
 
@@ -168,21 +168,21 @@ Partial Public Class pointForm
         loaddate()
 
         ' Each till gets its own settings file. When it is missing, it is seeded from the shared
-        ' template before loadsetings reads it at 182. This must follow LoadNetPath, because the
+        ' template before loadsetings reads it below. This must follow LoadNetPath, because the
         ' existence check uses NetPath.
-        temp2 = New FileInfo(NetPath & "posSetup" & computer & ".fil") ' check if file exists
-        If temp2.Exists = False Then
+        setupFile = New FileInfo(NetPath & "posSetup" & computer & ".fil") ' check if file exists
+        If setupFile.Exists = False Then
             MsgBox("Starting new POS settings file Please check Setups", MsgBoxStyle.SystemModal)
             loadone("posSetup.fil", 0, 1, 17, posCompSetupln)
             saveone("posSetup" & computer & ".fil", 0, 1, 17, posCompSetupln)
-            temp2 = Nothing
+            setupFile = Nothing
         End If
-        temp2 = New FileInfo(NetPath & "invSetup" & computer & ".fil") ' check if file exists
-        If temp2.Exists = False Then
+        setupFile = New FileInfo(NetPath & "invSetup" & computer & ".fil") ' check if file exists
+        If setupFile.Exists = False Then
             MsgBox("Starting new INVOICING settings file Please check Setups", MsgBoxStyle.SystemModal)
             loadone("invSetup.fil", 0, 1, 7, compsetupln)
             saveone("invSetup" & computer & ".fil", 0, 1, 7, compsetupln)
-            temp2 = Nothing
+            setupFile = Nothing
         End If
 
         LOADHEAD()
@@ -219,7 +219,7 @@ Partial Public Class pointForm
         stockpanel.Left = 1
         stockpanel.Top = 50
 
-        ' These positions depend on the height set at 109, so that assignment must come first.
+        ' These positions depend on the height set above, so that assignment must come first.
         HotKeyPanel.Top = Me.Height - (HotKeyPanel.Height + botpanel.Height + 26)
         HotKeyPanel.Left = 0
 
@@ -241,9 +241,9 @@ Partial Public Class pointForm
 
         ' With no saved current sale, a blank 80-line body and header are written so later loads
         ' find both files. Otherwise the unfinished sale is restored.
-        temp1 = New FileInfo(NetPath & "Curbot" & computer & ".pos") ' check if file exists
+        curbotFile = New FileInfo(NetPath & "Curbot" & computer & ".pos") ' check if file exists
 
-        If temp1.Exists = False Then
+        If curbotFile.Exists = False Then
 
             For I = 0 To 79
                 cleanposbot(posBot0.posItem0(I))
@@ -277,7 +277,7 @@ Partial Public Class pointForm
 
 
         ' PadRight(30) keeps Mid from running short on brief entries. Mid from position 6 skips
-        ' the "NN - " prefix added at 195, so "07 - Counter" shows as "Counter".
+        ' the "NN - " prefix added above, so "07 - Counter" shows as "Counter".
         StaffLabel.Text = Trim(Mid(salesCombo.SelectedItem.PadRight(30), 6, 24))
         ' The sale date is always reset to today, even for a restored sale.
         PosTop0.day0 = dateday0
@@ -528,7 +528,7 @@ Partial Public Class pointForm
         loadone("AllSetup.fil", 0, 1, 6, 1024) ' Load  Setup File
 
         ' Payment categories are kept within 101 to 150, and banks within 1 to 20. Anything
-        ' outside falls back to 101 or 1, and the corrected values are saved at 513.
+        ' outside falls back to 101 or 1, and the corrected values are saved below.
         If Val(AllSetup0.card1cat0) < 101 Or Val(AllSetup0.card1cat0) > 150 Then AllSetup0.card1cat0 = "101"
         If Val(AllSetup0.card2cat0) < 101 Or Val(AllSetup0.card2cat0) > 150 Then AllSetup0.card2cat0 = "101"
         If Val(AllSetup0.card3cat0) < 101 Or Val(AllSetup0.card3cat0) > 150 Then AllSetup0.card3cat0 = "101"
