@@ -24,8 +24,6 @@ Partial Public Class pointForm
             scanBox.Select()
             Exit Sub
         End If
-        Dim cle, progct As Integer
-        Dim popExist As String
         popupBut()
         If FileListBox.Visible = True Then
             FileListBox_DoubleClick(sender, e)
@@ -38,10 +36,7 @@ Partial Public Class pointForm
             fillboxs()
             editBut.Visible = True
             editokBut.Visible = False
-            popExist = "Curbot" + computer + ".pos"
-            progct = 1
-            cle = 1
-            saveone(popExist, progct, cle, 27, posbotln)
+            saveone("Curbot" + computer + ".pos", 1, 1, 27, posbotln)
             'end edit boot
         End If
 

@@ -69,7 +69,6 @@ Partial Public Class pointForm
 
     Private Sub paySavingData()
         Dim s As String
-        Dim j As Integer
         ' The order number prompt is skipped for paid sales when the setup asks for it only on
         ' unpaid ones.
         If Val(posCompSetup0.AskOrderNo0) = 1 Then
@@ -117,9 +116,8 @@ Partial Public Class pointForm
         PosTop0.card40 = tpaid(4).ToString & " "
         PosTop0.card50 = tpaid(5).ToString & " "
         PosTop0.eftpos0 = tpaid(7).ToString & " "
-        j = 1
         ' The current sale is written out before archives, takings and ledger are updated from it.
-        rwmod.saveone("Curtop" & computer & ".pos", j, 1, 28, postopln)
+        rwmod.saveone("Curtop" & computer & ".pos", 1, 1, 28, postopln)
         rwmod.saveone("Curbot" & computer & ".pos", 1, 1, 27, posbotln)
 
 
@@ -364,14 +362,14 @@ Partial Public Class pointForm
 
         ' Cash-out is asked for only when that setup value is 0.
         If Val(posCompSetup0.CashOutCk0) = 0 Then
-            ' The two styles add up to Yes/No/Cancel with No as default; 6 is Yes and 2 is Cancel.
-            I = MsgBox("Do you need CASH-OUT", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.DefaultButton2, " CASH OUT ")
-            If I = 6 Then
+            ' Yes, No and Cancel, with No as the default.
+            I = MsgBox("Do you need CASH-OUT", MsgBoxStyle.YesNoCancel + MsgBoxStyle.DefaultButton2, " CASH OUT ")
+            If I = MsgBoxResult.Yes Then
                 cashoutTag = 1
                 utilform.cashoutBut.Enabled = True
             End If
             ' Cancel abandons the payment; No goes on without cash-out.
-            If I = 2 Then Exit Sub
+            If I = MsgBoxResult.Cancel Then Exit Sub
         End If
 
         SkipPayWizzTag = 1
