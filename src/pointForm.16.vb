@@ -13,11 +13,11 @@ Partial Public Class pointForm
         If custrecnum < 1 Or custrecnum > custendi Then
             custrecnum = 1
             If posCompSetup0.Isoundoff0 <> "1" Then
-                Dim my As SoundPlayer
+                Dim player As SoundPlayer
                 ' Only a failure of the sound itself is passed over.
                 On Error Resume Next
-                my = New SoundPlayer("POSnot.WAV")
-                my.Play()
+                player = New SoundPlayer("POSnot.WAV")
+                player.Play()
                 On Error GoTo 0
             Else
                 Beep()
@@ -87,10 +87,10 @@ Partial Public Class pointForm
             If Trim$(UCase(keysfind)) = UCase(Trim$(parttemp0(plistnum).partnum0)) Then
                 partrecnum = Val(parttemp0(plistnum).recordNum0)
                 If posCompSetup0.Isoundoff0 <> "1" Then
-                    Dim my As SoundPlayer
+                    Dim player As SoundPlayer
                     On Error Resume Next
-                    my = New SoundPlayer("posdone.wav")
-                    my.Play()
+                    player = New SoundPlayer("posdone.wav")
+                    player.Play()
                     On Error GoTo 0
                 End If
                 AddPartToInv()
@@ -102,10 +102,10 @@ Partial Public Class pointForm
                 ' When sounds are off this gives a second Beep, so a miss always beeps at least
                 ' once.
                 If posCompSetup0.Isoundoff0 <> "1" Then
-                    Dim my As SoundPlayer
+                    Dim player As SoundPlayer
                     On Error Resume Next
-                    my = New SoundPlayer("POSnot.WAV")
-                    my.Play()
+                    player = New SoundPlayer("POSnot.WAV")
+                    player.Play()
                 Else
                     Beep()
                 End If
@@ -134,10 +134,10 @@ Partial Public Class pointForm
             If Mid$(UCase(parttemp0(plistnum).partnum0), 1, Len(keysfind)) = keysfind Then
                 partrecnum = Val(parttemp0(plistnum).recordNum0)
                 If posCompSetup0.Isoundoff0 <> "1" Then
-                    Dim my As SoundPlayer
+                    Dim player As SoundPlayer
                     On Error Resume Next
-                    my = New SoundPlayer("posdone.wav")
-                    my.Play()
+                    player = New SoundPlayer("posdone.wav")
+                    player.Play()
                     On Error GoTo 0
                 End If
                 AddPartToInv()
@@ -402,8 +402,8 @@ Partial Public Class pointForm
     End Sub
 
     Private Sub texitbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles texitbut.Click
-        ' An empty sale on the first act can exit at once. Otherwise the abort runs, and the form
-        ' stays open if the sale still has a total or more than one act.
+        ' An empty sale on account 1 can exit at once. Otherwise the abort runs, and the form
+        ' stays open if the sale still has a total or an account above 1.
         If Val(PosTop0.total0) = 0 And CInt(Val(PosTop0.actnum0)) = 1 Then
             Me.BringToFront()
         Else
