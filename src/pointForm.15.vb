@@ -8,8 +8,7 @@ Partial Public Class pointForm
         Dim qutext As String
         Dim Reply2 As MsgBoxResult
         qutext = ""
-        Dim fn2 As String = FILENAME & ".Pbf"
-        rwmod.loadone(fn2, 0, partrecnum, 1, 416)
+        rwmod.loadone(FILENAME & ".Pbf", 0, partrecnum, 1, 416)
         ' The reloaded record must still match the cached list entry; a mismatch means the list is
         ' stale and nothing is added.
         If UCase(Trim(partrec0.partnum0)) <> UCase(Trim(part0(partrecnum).partnum0)) Then
@@ -154,8 +153,7 @@ SetQutLoop:
         End If
 
         If Val(partrec0.LinkPartrecnum0) > 0 Then
-            fn2 = FILENAME & ".Pbf"
-            rwmod.loadone(fn2, 0, CInt(Val(partrec0.LinkPartrecnum0)), 23, 416)
+            rwmod.loadone(FILENAME & ".Pbf", 0, CInt(Val(partrec0.LinkPartrecnum0)), 23, 416)
             ' A linked part is checked against the linked record's stock. Example: qty 3 with
             ' LinkPartQut0 2 needs 6 in stock. Invoices whose status contains "BEQ" skip the
             ' check.
@@ -175,14 +173,14 @@ SetQutLoop:
                 If Val(partrec0.Stock0) < qty And InStr("BEQ", IvTopRec0.Stat0) = 0 Then
                     Reply2 = MsgBox("The Must have Stock option was Ticked and this item does not have enough stock!" & vbCr & "In stock -> " & partrec0.Stock0 & "Needed -> " & qty.ToString & vbCr & "Press YES to overide Must have Stock  OR  No to re-Enter Quantity.", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
                     ' Yes overrides the stock rule and goes on to the discount step.
-                    If Reply2 = MsgBoxResult.No Then J = 1 : GoTo SetQutLoop Else GoTo LinkAsk
+                    If Reply2 = MsgBoxResult.No Then J = 1 : GoTo SetQutLoop Else GoTo AskDiscount
 
 
                 End If
 
             End If
         End If
-LinkAsk:
+AskDiscount:
 
         If Val(partrec0.AskDiscount0) = 1 Or AskDisCk.Checked Or DiscountNxCk.Checked Then
             HotKeyPanel.Visible = False
@@ -363,11 +361,8 @@ scanIncr:
     ''' </summary>
     Public Sub getstring(ByRef qutext As String)
         Dim temp As String
-        Dim J, K As Integer
         temp = ""
-        J = 1
-        K = Len(qutext)
-        For I = J To K
+        For I = 1 To Len(qutext)
             If InStr(",0123456789.", Mid(qutext, I, 1)) = 0 Then
                 temp = temp & Mid(qutext, I, 1)
             End If
