@@ -111,7 +111,6 @@ Partial Public Class pointForm
 
 
     Private Sub salesCombo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles salesCombo.KeyDown
-        Dim ItemNum As Integer
         Dim wrong As Integer
         Dim letter As String
         If e.KeyData = Keys.Enter Then
@@ -124,8 +123,8 @@ Partial Public Class pointForm
             helpbox.Text = ""
         End If
         ' Key values 48 to 105 take in digits, letters and the number pad.
-        If (e.KeyValue < 48 Or e.KeyValue > 105) Then Exit Sub 'Number or letter
-        If e.KeyValue > 95 Then  'Number pad key.
+        If (e.KeyValue < Keys.D0 Or e.KeyValue > Keys.NumPad9) Then Exit Sub 'Number or letter
+        If e.KeyValue >= Keys.NumPad0 Then  'Number pad key.
             ' Number pad keys are 96 to 105; less 48 they become "0" to "9", e.g. NumPad5 is 101,
             ' which becomes 53, "5".
             letter = Chr(e.KeyValue - 48)
@@ -136,28 +135,28 @@ Partial Public Class pointForm
         keysfind = keysfind & letter
         e.SuppressKeyPress = True
         wrong = 0
-1:      helpbox.Text = keysfind
+SearchNames:
+        helpbox.Text = keysfind
         H = -1 'Can be Zero
         'Find only names that begin with keysfind
         For I = H + 1 To salesCombo.Items.Count - 1
             If Strings.Left(Trim(salesCombo.Items(I)) & Space(30), Len(keysfind)) = keysfind Then 'staff names all start with number so counts as just name
                 H = I
-                ItemNum = I
-                GoTo 2
+                GoTo ShowMatch
             ElseIf Mid(UCase(Trim(salesCombo.Items(I))) & Space(30), 6, Len(keysfind)) = keysfind Then 'Find any name not just begining
                 H = I
-                ItemNum = I
-                GoTo 2
+                GoTo ShowMatch
             End If
         Next
-2:      salesCombo.SelectedIndex = H
+ShowMatch:
+        salesCombo.SelectedIndex = H
         ' With no match, the search resets to the last letter and tries once more. wrong stops a
         ' second retry, leaving the selection cleared at -1.
         If H = -1 And wrong = 0 Then
             keysfind = letter
             wrong = 1
             Beep()
-            GoTo 1
+            GoTo SearchNames
         End If
     End Sub
 
@@ -232,8 +231,7 @@ Partial Public Class pointForm
 
         ' With a blank file box, the parts already in part0 are kept and only the list is rebuilt.
         If Not Trim(filebox.Text) = "" Then
-            Dim partFile As String = BCaseF(Trim(filebox.Text))
-            FILENAME = BCaseF(partFile)
+            FILENAME = BCaseF(Trim(filebox.Text))
             Cursor = Cursors.WaitCursor
             rwmod.LOADpartFile(FILENAME & ".Pbf", partarayENDI, 416)
 
@@ -476,7 +474,7 @@ Partial Public Class pointForm
 
 #Region " Scan by Sort "
 
-    'Sort and change record so we click on correct part. FocusedItem.Tag = plistnum.ToString.  
+    'Sort and change record so we click on correct part.
     Private Sub PartsList_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles PartsList.ColumnClick
         If PartsList.Items.Count = 0 Then Exit Sub
 
@@ -526,7 +524,8 @@ Partial Public Class pointForm
 
     Private Sub PartsList_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles PartsList.KeyPress
         'stops search for key in NextList and then searches from begining at next key press.
-1:      If Asc(e.KeyChar) < 32 Or Asc(e.KeyChar) > 126 Then  'allow all chrs above 32 and less than 126 
+CheckKey:
+        If Asc(e.KeyChar) < 32 Or Asc(e.KeyChar) > 126 Then  'allow characters 32 to 126
             keysfind = ""
             typedIn = ""
             Exit Sub
@@ -554,7 +553,7 @@ Partial Public Class pointForm
                     Beep()
                     keysfind = ""
                     repeat = 1
-                    GoTo 1
+                    GoTo CheckKey
                 End If
             End If
         End If
