@@ -51,7 +51,7 @@ Partial Public Class pointForm
 
         ' load bottom -----------
         For row = 0 To 79
-            ' ivlist0 is read from index 1, so invoice line n+1 fills screen row n.
+            ' ivlist0 is read from index 1, so invoice line n+1 fills sale line n.
             posBot0.posItem0(row).linkQty0 = ivlist0(row + 1).linkQty0
             posBot0.posItem0(row).recordNum0 = ivlist0(row + 1).recordNum0
             posBot0.posItem0(row).FileName0 = ivlist0(row + 1).FileName0
@@ -65,7 +65,7 @@ Partial Public Class pointForm
             posBot0.posItem0(row).Retail0 = ivlist0(row + 1).Retail0
             posBot0.posItem0(row).TaxBeforMarkup0 = ivlist0(row + 1).TaxBeforMarkup0
         Next
-        ' set lastpage2 to a space so that it will always save on next + page
+        ' Page2recnum0 is blanked, so the next save of lines 21 to 80 takes a new invbot2.iv4 record
         IvTopRec0.Page2recnum0 = Space(5)
 
 

@@ -179,7 +179,7 @@ Partial Public Class pointForm
                         TrxSellT = TrxSell - tax
                         posBot0.posItem0(lastRec).cost0 = TrxSellT.ToString.PadLeft(10)
                     Else
-                        posBot0.posItem0(lastRec).cost0 = Trim(TrxSell.ToString).PadLeft(10)
+                        posBot0.posItem0(lastRec).cost0 = TrxSell.ToString.PadLeft(10)
                     End If
                 End If
             End If
@@ -303,7 +303,7 @@ Partial Public Class pointForm
             Else
                 tax = Val(taxbox(row).Text) / 100
             End If
-            newSell = Val(sender.text.ToString)
+            newSell = Val(sender.text)
             If tax <> 0 Then newSell = newSell + newSell * tax
             sender.text = newSell.ToString
             taxbox(row).Select()

@@ -9,20 +9,20 @@ Partial Public Class pointForm
     Private Sub priceBox_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles priceBox1.Leave, priceBox2.Leave, priceBox3.Leave, priceBox4.Leave, priceBox5.Leave, priceBox6.Leave, priceBox7.Leave
         ' The box's Tag holds its 1-based visible row, so Tag + rowstart - 1 is the item's index
         ' in posItem0. For example, Tag 3 with rowstart 11 gives item 13.
-        posBot0.posItem0(Val(sender.tag) + rowstart - 1).Sell0 = Trim(Val(sender.Text).ToString).PadLeft(10)
+        posBot0.posItem0(Val(sender.tag) + rowstart - 1).Sell0 = Val(sender.Text).ToString.PadLeft(10)
         ' Any tier price still zero takes the price just typed. A later tier switch then copies
         ' this price instead of setting the line to zero.
         If Val(posBot0.posItem0(Val(sender.tag) + rowstart - 1).Wholesale0) = 0 Then
-            posBot0.posItem0(Val(sender.tag) + rowstart - 1).Wholesale0 = Trim(Val(sender.Text).ToString).PadLeft(10)
+            posBot0.posItem0(Val(sender.tag) + rowstart - 1).Wholesale0 = Val(sender.Text).ToString.PadLeft(10)
         End If
         If Val(posBot0.posItem0(Val(sender.tag) + rowstart - 1).Bulk0) = 0 Then
-            posBot0.posItem0(Val(sender.tag) + rowstart - 1).Bulk0 = Trim(Val(sender.Text).ToString).PadLeft(10)
+            posBot0.posItem0(Val(sender.tag) + rowstart - 1).Bulk0 = Val(sender.Text).ToString.PadLeft(10)
         End If
         If Val(posBot0.posItem0(Val(sender.tag) + rowstart - 1).Trade0) = 0 Then
-            posBot0.posItem0(Val(sender.tag) + rowstart - 1).Trade0 = Trim(Val(sender.Text).ToString).PadLeft(10)
+            posBot0.posItem0(Val(sender.tag) + rowstart - 1).Trade0 = Val(sender.Text).ToString.PadLeft(10)
         End If
         If Val(posBot0.posItem0(Val(sender.tag) + rowstart - 1).Retail0) = 0 Then
-            posBot0.posItem0(Val(sender.tag) + rowstart - 1).Retail0 = Trim(Val(sender.Text).ToString).PadLeft(10)
+            posBot0.posItem0(Val(sender.tag) + rowstart - 1).Retail0 = Val(sender.Text).ToString.PadLeft(10)
         End If
         ' On leaving, the box shows the line total, not the unit price. For example, Sell 2.50
         ' with Qty 4 shows 10. priceBox_Enter puts the unit price back.
@@ -59,8 +59,8 @@ Partial Public Class pointForm
 
     Private Sub textBox_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.Enter, TextBox2.Enter, TextBox3.Enter, TextBox4.Enter, TextBox5.Enter, TextBox6.Enter, TextBox7.Enter
         Eboxtext = sender
-        ' keyenter tells the other handlers which kind of box is being edited: 2 text, 3 price, 4
-        ' tax, 5 qty, 0 customer fields.
+        ' keyenter tells the other handlers which kind of box is being edited: 1 scan, 2 text, 3
+        ' price, 4 tax, 5 qty, 6 find, 0 customer fields.
         keyenter = 2
         keyPanel.Visible = True
         HotKeyPanel.Visible = False
@@ -175,7 +175,7 @@ Partial Public Class pointForm
     Private Sub AskcustCk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AskcustCk.Click
         ' Showing the customer list needs asking for the customer, so turning asking off also
         ' turns the list off.
-        If AskcustCk.Checked = 0 Then
+        If AskcustCk.Checked = False Then
             ShowCustListCk.Checked = False
             posCompSetup0.Customerlistshow0 = "0"
         End If
@@ -360,8 +360,7 @@ Partial Public Class pointForm
             ' The user is only asked to reprice when the sale has a nonzero total. Answering No
             ' leaves every line as it is.
             If ivTotAmt <> 0 Then
-                Dim resp As Boolean = (MsgBox("Do you wish to reset sell amounts to the Retail rate?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Change Price Rate") = MsgBoxResult.No)
-                If resp = True Then Exit Sub
+                If MsgBox("Do you wish to reset sell amounts to the Retail rate?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Change Price Rate") = MsgBoxResult.No Then Exit Sub
                 ' All 80 item slots are checked, and slots with a blank FileName0 are skipped.
                 For I = 0 To 79
                     If Trim(posBot0.posItem0(I).FileName0) <> "" Then
@@ -390,8 +389,7 @@ Partial Public Class pointForm
             TradeCk.BackgroundImage = My.Resources.butinorg
             ' Same reprice flow as Retail, using the Trade price.
             If ivTotAmt <> 0 Then
-                Dim resp As Boolean = (MsgBox("Do you wish to reset sell amounts to the Trade rate?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Change Price Rate") = MsgBoxResult.No)
-                If resp = True Then Exit Sub
+                If MsgBox("Do you wish to reset sell amounts to the Trade rate?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Change Price Rate") = MsgBoxResult.No Then Exit Sub
                 For I = 0 To 79
                     If Trim(posBot0.posItem0(I).FileName0) <> "" Then
                         ' The call order around Sell0 must stay as in RetailCk_CheckedChanged.
