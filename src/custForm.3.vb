@@ -15,11 +15,9 @@ Partial Public Class custForm
     ''' </summary>
     Sub Printcust(ByVal e As System.Object)
 
-        On Error GoTo L0
-        Dim lipos As Integer
+        On Error GoTo PrintError
         Dim TopP As Integer
         Dim textx As String
-        lipos = 5
         TopP = 30
 
 
@@ -184,7 +182,7 @@ Partial Public Class custForm
         custlist.Focus()
         Exit Sub
 
-L0:  'when the document is not printing properly
+PrintError:  'when the document is not printing properly
         MsgBox("line" & Str(J) + " Error in document " + Str(Err.Number) + Err.Description)
 
     End Sub
@@ -223,7 +221,7 @@ L0:  'when the document is not printing properly
     End Sub
     ''' <summary>
     ''' Prints one page of the list per call, either every entry or only the selected ones when CNT
-    ''' is 6.
+    ''' is MsgBoxResult.Yes.
     ''' </summary>
     Sub printlist(ByVal e As System.Object)
 
@@ -233,13 +231,12 @@ L0:  'when the document is not printing properly
             J = 1
         End If
 
-        On Error GoTo L1
-        Dim lipos As Integer
+        On Error GoTo PrintError
         Dim TopP As Integer
         Dim textx As String
 
 
-        If CNT = 6 Then
+        If CNT = MsgBoxResult.Yes Then
             PrintTopBox(e, "Selected " + BCaseF(LCase(toplabel.Text)), 0)
         Else
 
@@ -249,7 +246,6 @@ L0:  'when the document is not printing properly
         PFontBold = True
         PFontItalic = True
 
-        lipos = 5
         TopP = 70
 
 
@@ -285,18 +281,18 @@ L0:  'when the document is not printing properly
         PFontItalic = False
         TopP = TopP + 5
         PFontSize = 8
-        If CNT = 6 Then
-            ' In selected-only mode (CNT = 6), list item J - 1 matches array entry J, since the
+        If CNT = MsgBoxResult.Yes Then
+            ' In selected-only mode, list item J - 1 matches array entry J, since the
             ' ListView counts from 0 and custtemparay0 from 1.
             While J <= custtempendi
                 If custlist.Items(J - 1).Selected Then
                     PrintListLine(e, TopP, J)
-                    ' J is advanced here because the jump to L0 skips the increment below; J keeps
+                    ' J is advanced here because the jump to EndOfPage skips the increment below; J keeps
                     ' its value so the next page call resumes at the following entry.
                     If TopP > 1050 Then
                         J = J + 1
                         pageNum = pageNum + 1
-                        GoTo L0
+                        GoTo EndOfPage
                     End If
                 End If
                 J = J + 1
@@ -308,19 +304,19 @@ L0:  'when the document is not printing properly
                 J = J + 1
 
                 ' The page breaks after the entry that crosses 1050, so an entry can end below
-                ' that mark. A pageNum above 0 tells L0 to print the continuation note instead of
+                ' that mark. A pageNum above 0 tells EndOfPage to print the continuation note instead of
                 ' the total.
                 If TopP > 1050 Then
                     pageNum = pageNum + 1
-                    GoTo L0
+                    GoTo EndOfPage
                 End If
             End While
 
         End If
-        ' Reaching this point means the list is finished, and a pageNum of 0 makes L0 print the
+        ' Reaching this point means the list is finished, and a pageNum of 0 makes EndOfPage print the
         ' total.
         pageNum = 0
-L0:  'end of page
+EndOfPage:  'end of page
         PDrawWidth = 0.25
         If P <> 0 Then
             PrintLine(e, 565, 90, 565, TopP)
@@ -341,7 +337,7 @@ L0:  'end of page
             TopP = TopP + 10
             PFontBold = True
 
-            If CNT = 6 Then
+            If CNT = MsgBoxResult.Yes Then
                 textx = "Total Listed =" & Str((custlist.SelectedIndices.Count))
                 PrintText(e, textx, 300, TopP, False)
             Else
@@ -355,7 +351,7 @@ L0:  'end of page
 
         Exit Sub
 
-L1: 'for when the document is not printing properly 
+PrintError: 'for when the document is not printing properly 
         MsgBox("line" + Str(J) + " Error in document " + Str(Err.Number) + Err.Description)
         pageNum = 0
 
@@ -365,7 +361,7 @@ L1: 'for when the document is not printing properly
     ''' 43 when P is 0, separator included.
     ''' </summary>
     Private Sub PrintListLine(ByVal e As System.Object, ByRef T As Integer, ByVal AC As Integer)
-        ' this prints on a list custLine
+        ' prints one customer line of the list
 
         Dim textx As String
         If P <> 0 Then
@@ -475,7 +471,7 @@ L1: 'for when the document is not printing properly
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
-        On Error GoTo l0
+        On Error GoTo TickError
         ' Each enable gives one tick. The key and mouse handlers re-enable the timer, so the
         ' details refresh only after a key is released or the list is clicked.
         Timer1.Enabled = False
@@ -483,7 +479,7 @@ L1: 'for when the document is not printing properly
 
 
             ' The array starts at 1, so list index 0 is entry 1. If no item has focus, the error
-            ' goes to l0, and Resume Next carries on with the next line.
+            ' goes to TickError, and Resume Next carries on with the next line.
             custlistindex = custlist.FocusedItem.Index
             mobbox.Text = Trim(custtemparay0(custlistindex + 1).MOB0)
             sparebox.Text = Trim(custtemparay0(custlistindex + 1).spare10)
@@ -504,7 +500,7 @@ L1: 'for when the document is not printing properly
             custInputForm.Activate()
         End If
         Exit Sub
-l0:
+TickError:
         Beep()
         MsgBox("error in timer tick")
         Resume Next
@@ -545,7 +541,7 @@ l0:
 
     Private Sub custlist_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles custlist.KeyPress
 
-L0:
+CheckKey:
         ' Control keys and characters outside printable ASCII clear the typed search.
         If Asc((e.KeyChar)) < 32 Or Asc((e.KeyChar)) > 126 Then
             keysfind = ""
@@ -576,7 +572,7 @@ L0:
             resetlistall()
         End If
 
-        keysfind = keysfind & CStr(e.KeyChar)
+        keysfind = keysfind & e.KeyChar
 
 
         For I = 1 To custtempendi
@@ -616,7 +612,7 @@ L0:
             keysfind = ""
 
             repeat = 1
-            GoTo L0
+            GoTo CheckKey
         End If
         ' Clearing KeyChar stops the ListView running its own type-ahead over this selection.
         e.KeyChar = Chr(0)

@@ -344,7 +344,7 @@ Partial Public Class custForm
         Clipboard.Clear()
         ' The appended space means SetText never gets an empty string, which it rejects, even when
         ' the box is blank.
-        Clipboard.SetText(Trim(sender.text.ToString) & " ")
+        Clipboard.SetText(Trim(sender.text) & " ")
     End Sub
 
     Private Sub PhBox_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PhBox.MouseEnter, mobbox.MouseEnter, FaxBox.MouseEnter

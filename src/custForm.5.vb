@@ -25,22 +25,22 @@ Partial Public Class custForm
     End If
     keysfind = hiddenTextBox.Text
     findLabel.Text = keysfind
-Ljump1:
+SearchList:
     For I = 1 To custtempendi
       ' Numbers are compared zero-padded to five characters: "42" becomes "00042".
       If Strings.Right("00000" & keysfind, 5) = custtemparay0(I).custnum0 Then
         custlistnum = I
         repeat = 0
-        GoTo Ljump2
+        GoTo SearchDone
       End If
 
       If Mid(UCase(custtemparay0(I).name0), 1, Len(keysfind)) = UCase(keysfind) Then
         custlistnum = I
         repeat = 0
-        GoTo Ljump2
+        GoTo SearchDone
       End If
     Next I
-Ljump2:
+SearchDone:
     If I = custtempendi + 1 Then
       If repeat = 1 Then
         keysfind = ""
@@ -54,7 +54,7 @@ Ljump2:
         ' makes a second miss beep and stop instead of retrying.
         repeat = 1
         hiddenTextBox.Text = pkey
-        GoTo Ljump1
+        GoTo SearchList
       End If
     End If
     ' custlistnum is 1-based and list indexes are 0-based: entry 3 is index 2.

@@ -232,8 +232,8 @@ Partial Public Class custForm
         loadone("ANamedata.bw1", 0, custrecnum, 10, custln)
         If custrec0.locktag0 = "1" Then
             I = MsgBox("THIS RECORD IS TAGGED AS IN USE BY ANOTHER USER PLEASE CHECK" + Chr(13) + "THAT NO OTHER USER HAS THIS RECORD OPEN " + Chr(13) + "Press OK if safe to change only.", MsgBoxStyle.Information + MsgBoxStyle.OkCancel)
-            ' A return of 2 is Cancel, which leaves the record untouched.
-            If I = 2 Then Exit Sub
+            ' Cancel leaves the record untouched.
+            If I = MsgBoxResult.Cancel Then Exit Sub
         End If
         ' The lock tag is written back to the file before the edit dialog opens, so other users
         ' reading this record see it as in use.
@@ -303,10 +303,10 @@ Partial Public Class custForm
 
     Private Sub printlistbut()
         CNT = 0
-        ' Only a YES reply (6) keeps CNT nonzero, meaning print the selected items; anything else
+        ' Only a YES reply keeps CNT nonzero, meaning print the selected items; anything else
         ' prints all.
         If custlist.SelectedIndices.Count > 1 Then CNT = MsgBox("Press YES to print Selected Items Only" & Chr(13) & _
-                                                                "Press NO to print All items.", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "More than one Item was selected") : If CNT <> 6 Then CNT = 0
+                                                                "Press NO to print All items.", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "More than one Item was selected") : If CNT <> MsgBoxResult.Yes Then CNT = 0
         doctype = 2
         printtype()
         Me.Activate()
