@@ -35,27 +35,12 @@ Partial Public Class custForm
     Friend WithEvents butPanel As System.Windows.Forms.Panel
     Friend WithEvents hiddenTextBox As System.Windows.Forms.TextBox
     Friend WithEvents KeyBdBut As System.Windows.Forms.Button
-    ''' <summary>
-    ''' Like Timer1, this timer ticks on the UI thread and only while Enabled is True.
-    ''' </summary>
     Friend WithEvents Timerscroll As System.Windows.Forms.Timer
 
-    ''' <summary>
-    ''' Dim at class level makes these fields Private. The string fields start as Nothing and the
-    ''' Integer fields as 0 until code sets them.
-    ''' </summary>
     Dim pkey As String
     Dim lastselected As Integer
     Dim rf As Integer
     Dim repeat As Integer
-    Dim keyPressed As String
-    Dim retotaltags As Integer
     Dim starttag As Integer
     Dim pag As Integer
-    Dim start As Integer
-    ''' <summary>
-    ''' Color is a structure, so New Color gives the same value as Color.Empty, for which IsEmpty is
-    ''' True.
-    ''' </summary>
-    Dim z As Color = New Color
 End Class
