@@ -210,23 +210,23 @@ Public Class utilform
 
     Private Sub backkey_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles backkey.MouseDown
         backkey.BackColor = Color.LightGoldenrodYellow
-        Dim pre As String
-        Dim ve As String
+        Dim textl As String
+        Dim textr As String
         Dim index As Integer
         ' With a selection, Backspace does not delete it. It moves the caret to the end and then
         ' removes one character.
         If TextBox.SelectedText.Length > 0 Then TextBox.Select(TextBox.Text.Length, 0)
-        pre = ""
-        ve = ""
+        textl = ""
+        textr = ""
         index = TextBox.SelectionStart
         If index < 1 Then
         Else
             ' Mid is 1-based, so this removes the character just before the caret. For "1234" with
-            ' the caret at 2, pre is "1", ve is "34", the result is "134" and the caret moves to
-            ' 1.
-            pre = Mid(TextBox.Text, 1, index - 1)
-            If index < TextBox.Text.Length Then ve = Mid(TextBox.Text, index + 1, TextBox.Text.Length - index)
-            TextBox.Text = pre & ve
+            ' the caret at 2, textl is "1", textr is "34", the result is "134" and the caret moves
+            ' to 1.
+            textl = Mid(TextBox.Text, 1, index - 1)
+            If index < TextBox.Text.Length Then textr = Mid(TextBox.Text, index + 1, TextBox.Text.Length - index)
+            TextBox.Text = textl & textr
             index = index - 1
             TextBox.Select()
             TextBox.SelectionStart = index
@@ -235,23 +235,23 @@ Public Class utilform
 
     Private Sub DelKey_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DelKey.MouseDown
         DelKey.BackColor = Color.LightGoldenrodYellow
-        Dim pre As String
-        Dim ve As String
+        Dim textl As String
+        Dim textr As String
         Dim index As Integer
         index = TextBox.SelectionStart
         If TextBox.SelectedText.Length > 0 Then
             TextBox.Text = TextBox.Text.Remove(TextBox.SelectionStart, TextBox.SelectedText.Length)
         Else
-            pre = ""
-            ve = ""
+            textl = ""
+            textr = ""
             If index > TextBox.Text.Length Then
             Else
-                pre = Mid(TextBox.Text, 1, index)
+                textl = Mid(TextBox.Text, 1, index)
                 ' This drops the character just after the caret. For "1234" with the caret at 1,
-                ' the result is "134". With the caret at the end, ve stays empty and the text is
+                ' the result is "134". With the caret at the end, textr stays empty and the text is
                 ' unchanged.
-                If index < TextBox.Text.Length Then ve = Mid(TextBox.Text, index + 2, TextBox.Text.Length - index - 1)
-                TextBox.Text = pre & ve
+                If index < TextBox.Text.Length Then textr = Mid(TextBox.Text, index + 2, TextBox.Text.Length - index - 1)
+                TextBox.Text = textl & textr
                 TextBox.Select()
                 TextBox.SelectionStart = index
             End If
