@@ -2,10 +2,6 @@
 Partial Public Class custForm
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' InitializeComponent must run before anything else, because every control field below is
-    ''' Nothing until it is created there.
-    ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()
@@ -14,14 +10,9 @@ Partial Public Class custForm
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Managed components are released only when disposing is True, because during finalization
-        ' they may already be collected. components stays Nothing when the form holds no
-        ' container-owned components, hence the check.
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
-        ' The base call must run even when components is Nothing, since it destroys the window
-        ' handle and disposes the child controls.
         MyBase.Dispose(disposing)
     End Sub
 

@@ -6,10 +6,6 @@ Partial Public Class pointForm
 
     Public colorbut(9) As Color
     Dim tpaid(8) As Decimal
-    ''' <summary>
-    ''' Each box array holds eight rows, indices 0 to 7, because Visual Basic bounds give the upper
-    ''' index.
-    ''' </summary>
     Dim partbox(7) As TextBox, desbox(7) As TextBox, taxbox(7) As TextBox, sellbox(7) As TextBox, Qtybox(7) As TextBox
     Dim hotbut(44) As Button
     Dim sort As Integer = 1
@@ -25,8 +21,6 @@ Partial Public Class pointForm
                 components.Dispose()
             End If
         Finally
-            ' Base disposal sits in Finally so the form is still released if disposing components
-            ' throws.
             MyBase.Dispose(disposing)
         End Try
     End Sub

@@ -62,11 +62,6 @@ Partial Public Class pointForm
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents stockpanel As System.Windows.Forms.Panel
-    ''' <summary>
-    ''' Each ListView row keeps the first column's text in the item itself and the later columns in
-    ''' SubItems. Those indexes follow the order of the Columns collection, not the order of these
-    ''' field declarations.
-    ''' </summary>
     Friend WithEvents PartsList As System.Windows.Forms.ListView
     Friend WithEvents recnum As System.Windows.Forms.ColumnHeader
     Friend WithEvents Part As System.Windows.Forms.ColumnHeader
@@ -94,11 +89,6 @@ Partial Public Class pointForm
     Friend WithEvents findCk As System.Windows.Forms.CheckBox
     Friend WithEvents Label28 As System.Windows.Forms.Label
     Friend WithEvents PostBox As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' A Windows Forms Timer raises Tick on the UI thread, so its handler can touch controls
-    ''' directly. A long handler also stalls the screen while it runs. This applies to Timer1 and
-    ''' TimerPole as well.
-    ''' </summary>
     Friend WithEvents Timerscroll As System.Windows.Forms.Timer
     Friend WithEvents CustNameLabel As System.Windows.Forms.Label
     Friend WithEvents paywizBut As System.Windows.Forms.Button
@@ -115,8 +105,8 @@ Partial Public Class pointForm
     Friend WithEvents LockStaffCk As System.Windows.Forms.CheckBox
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     ''' <summary>
-    ''' This FileListBox type comes from the Microsoft.VisualBasic.Compatibility assembly. The form
-    ''' only compiles while the project keeps that reference.
+    ''' This FileListBox type comes from the Microsoft.VisualBasic.Compatibility assembly; the
+    ''' project builds it from the stand-in in stubs/.
     ''' </summary>
     Friend WithEvents FileListBox As Microsoft.VisualBasic.Compatibility.VB6.FileListBox
     Friend WithEvents ExitFindBut As System.Windows.Forms.Button
@@ -149,16 +139,7 @@ Partial Public Class pointForm
     Friend WithEvents Nkey9 As System.Windows.Forms.Label
     Friend WithEvents Nkey8 As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' At class level Dim means Private, so this field and the Dim fields below are visible only to
-    ''' this class and its other partial files, not to other forms.
-    ''' </summary>
     Dim hotkeyShowoff As Integer
-    ''' <summary>
-    ''' These Public fields can be read and written by any code holding this form instance, so a
-    ''' change of type or meaning reaches beyond this class. Integer fields start at 0 until
-    ''' assigned.
-    ''' </summary>
     Public row As Integer
     Public rowstart As Integer
     Public botrecnum As Integer ' number of the record on the bottom of the screen
@@ -169,11 +150,6 @@ Partial Public Class pointForm
     Dim partrecnum As Integer
     Dim plistindex As Integer
     Dim repeat As Integer
-    ''' <summary>
-    ''' This String starts as Nothing, not as an empty string. VB's = operator treats Nothing as
-    ''' equal to "", but member calls such as .Length throw until a value is assigned. The same
-    ''' holds for finddata.
-    ''' </summary>
     Dim typedIn As String
     Dim rf As Integer
     Dim finddata As String
