@@ -1,7 +1,7 @@
 ''' <summary>
 ''' A list to choose from: listmode 1 the invoices of the till's book (posCompSetup0.ivprefix0),
 ''' the chosen one recalled into the till; listmode 2 this month's archive of sales, the chosen
-''' one printed again. The page print-out, printtype, is in listForm.2.vb.
+''' one printed again. The page print-out, printtype, is in listForm.Print.vb.
 ''' </summary>
 Partial Public Class listForm
 

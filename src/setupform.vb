@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The till's setup dialog: quick pay buttons, the cash-out question and the lay-by button.
-''' Its drawer, pole display and docket printing members are in setupform.2.vb.
+''' Its drawer, pole display and docket printing members are in setupform.Devices.vb.
 ''' </summary>
 Partial Public Class setupform
 
