@@ -71,8 +71,8 @@ Public Module PrintModule
     End Function
 
     ''' <summary>
-    ''' The lowest y (page units, before aliney) that still lies on the page. Mono's print Graphics has
-    ''' no clip bounds, so the page size stands in there.
+    ''' The lowest y (page units, before aliney) that still lies on the page. Mono's print Graphics
+    ''' has no clip bounds, so the page size stands in there.
     ''' </summary>
     Public Function PrnPageBottom(ByVal e As Object) As Single
         Dim g As Graphics = PrnGraphics(e)

@@ -287,8 +287,8 @@ PrintError:  'when the document is not printing properly
             While J <= custtempendi
                 If custlist.Items(J - 1).Selected Then
                     PrintListLine(e, TopP, J)
-                    ' J is advanced here because the jump to EndOfPage skips the increment below; J keeps
-                    ' its value so the next page call resumes at the following entry.
+                    ' J is advanced here because the jump to EndOfPage skips the increment below;
+                    ' J keeps its value so the next page call resumes at the following entry.
                     If TopP > 1050 Then
                         J = J + 1
                         pageNum = pageNum + 1
@@ -304,8 +304,8 @@ PrintError:  'when the document is not printing properly
                 J = J + 1
 
                 ' The page breaks after the entry that crosses 1050, so an entry can end below
-                ' that mark. A pageNum above 0 tells EndOfPage to print the continuation note instead of
-                ' the total.
+                ' that mark. A pageNum above 0 tells EndOfPage to print the continuation note
+                ' instead of the total.
                 If TopP > 1050 Then
                     pageNum = pageNum + 1
                     GoTo EndOfPage
@@ -313,8 +313,8 @@ PrintError:  'when the document is not printing properly
             End While
 
         End If
-        ' Reaching this point means the list is finished, and a pageNum of 0 makes EndOfPage print the
-        ' total.
+        ' Reaching this point means the list is finished, and a pageNum of 0 makes EndOfPage
+        ' print the total.
         pageNum = 0
 EndOfPage:  'end of page
         PDrawWidth = 0.25
